@@ -4,7 +4,7 @@ Imports System.IO
 
 Public Class Activator
 
-    Dim ACTIVE_CODE As String
+    Friend ACTIVE_CODE As String
 
 
     Private Sub Activator_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -71,7 +71,7 @@ submit:
 
     End Sub
     'Validate script
-    Private Function check_validity(ByVal Lic_num As String)
+    Friend Function check_validity(ByVal Lic_num As String)
 
 
         Dim myVal As String
@@ -493,7 +493,7 @@ enter2code:
     End Sub
 
     'Calculates the activation code for a license number
-    Private Function Calc_code(ByVal Lic_Num As String)
+    Friend Function Calc_code(ByVal Lic_Num As String)
         Dim i As Integer
         Dim def As String
         'Below splits input into array of numbers that were separated by ~ sign.

@@ -131,7 +131,7 @@ Partial Class Converter
         Me.New_Yld.Name = "New_Yld"
         Me.New_Yld.Size = New System.Drawing.Size(21, 24)
         Me.New_Yld.TabIndex = 6
-        Me.New_Yld.Text = "0"
+        Me.New_Yld.Text = "1"
         '
         'ExportRecipe
         '

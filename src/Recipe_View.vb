@@ -152,7 +152,7 @@ Public Class Recipe_View
                         book = appet.ReadLine
                         price(cnt) = book
                         cnt = cnt + 1
-                        name = Left(book, 8)
+                        name = Microsoft.VisualBasic.Left(book, 8)
                     Loop Until name = "This rec" Or book Is Nothing
                     'Array for scanning-----------------------------------
                     book = appet.ReadLine
@@ -168,7 +168,7 @@ Public Class Recipe_View
                         ' the list name, so a 20-character line gives a 12-character name. A first
                         ' line shorter than eight characters makes the length negative, Right
                         ' raises an error and the load jumps to Err_Section.
-                        name = Right(name, l - 8)
+                        name = Microsoft.VisualBasic.Right(name, l - 8)
                         ' App_List is sorted, so names appear alphabetically rather than in file
                         ' order.
                         App_List.Items.Add(name)
@@ -212,14 +212,14 @@ Public Class Recipe_View
                         dsrt = dessert.ReadLine
                         price(cnt) = dsrt
                         cnt = cnt + 1
-                        names = Left(dsrt, 8)
+                        names = Microsoft.VisualBasic.Left(dsrt, 8)
                     Loop Until names = "This rec" Or dsrt Is Nothing
                     'Array for scanning-----------------------------------
                     dsrt = dessert.ReadLine
                     If price(0) <> "" Then
                         names = price(0)
                         lpu = names.Length
-                        names = Right(names, lpu - 8)
+                        names = Microsoft.VisualBasic.Right(names, lpu - 8)
                         Dess_List.Items.Add(names)
                         If Shop_Make.Checked = True Then
                             Shopping_List.Recipe_List.Items.Add(names)
@@ -259,14 +259,14 @@ Public Class Recipe_View
                         slow = crock.ReadLine
                         price(cnt) = slow
                         cnt = cnt + 1
-                        roast = Left(slow, 8)
+                        roast = Microsoft.VisualBasic.Left(slow, 8)
                     Loop Until roast = "This rec" Or slow Is Nothing
                     'Array for scanning-----------------------------------
                     slow = crock.ReadLine
                     If price(0) <> "" Then
                         roast = price(0)
                         lorikeet = roast.Length
-                        roast = Right(roast, lorikeet - 8)
+                        roast = Microsoft.VisualBasic.Right(roast, lorikeet - 8)
                         CrockList.Items.Add(roast)
                         If Shop_Make.Checked = True Then
                             Shopping_List.Recipe_List.Items.Add(roast)
@@ -306,14 +306,14 @@ Public Class Recipe_View
                         wat = drink.ReadLine
                         price(cnt) = wat
                         cnt = cnt + 1
-                        smr = Left(wat, 8)
+                        smr = Microsoft.VisualBasic.Left(wat, 8)
                     Loop Until smr = "This rec" Or wat Is Nothing
                     'Array for scanning-----------------------------------
                     wat = drink.ReadLine
                     If price(0) <> "" Then
                         smr = price(0)
                         lot = smr.Length
-                        smr = Right(smr, lot - 8)
+                        smr = Microsoft.VisualBasic.Right(smr, lot - 8)
                         Drink_List.Items.Add(smr)
                         If Shop_Make.Checked = True Then
                             Shopping_List.Recipe_List.Items.Add(smr)
@@ -352,14 +352,14 @@ Public Class Recipe_View
                         ent_s = ent.ReadLine
                         price(cnt) = ent_s
                         cnt = cnt + 1
-                        ent_n = Left(ent_s, 8)
+                        ent_n = Microsoft.VisualBasic.Left(ent_s, 8)
                     Loop Until ent_n = "This rec" Or ent_s Is Nothing
                     'Array for scanning-----------------------------------
                     ent_s = ent.ReadLine
                     If price(0) <> "" Then
                         ent_n = price(0)
                         kay = ent_n.Length
-                        ent_n = Right(ent_n, kay - 8)
+                        ent_n = Microsoft.VisualBasic.Right(ent_n, kay - 8)
                         Ent_List.Items.Add(ent_n)
                         If Shop_Make.Checked = True Then
                             Shopping_List.Recipe_List.Items.Add(ent_n)
@@ -398,14 +398,14 @@ Public Class Recipe_View
                         mandia_s = brfs.ReadLine
                         price(cnt) = mandia_s
                         cnt = cnt + 1
-                        nate_n = Left(mandia_s, 8)
+                        nate_n = Microsoft.VisualBasic.Left(mandia_s, 8)
                     Loop Until nate_n = "This rec" Or mandia_s Is Nothing
                     'Array for scanning-----------------------------------
                     mandia_s = brfs.ReadLine
                     If price(0) <> "" Then
                         nate_n = price(0)
                         kay6 = nate_n.Length
-                        nate_n = Right(nate_n, kay6 - 8)
+                        nate_n = Microsoft.VisualBasic.Right(nate_n, kay6 - 8)
                         break_list.Items.Add(nate_n)
                         If Shop_Make.Checked = True Then
                             Shopping_List.Recipe_List.Items.Add(nate_n)
@@ -444,14 +444,14 @@ Public Class Recipe_View
                         st = sa.ReadLine
                         price(cnt) = st
                         cnt = cnt + 1
-                        smish = Left(st, 8)
+                        smish = Microsoft.VisualBasic.Left(st, 8)
                     Loop Until smish = "This rec" Or st Is Nothing
                     'Array for scanning-----------------------------------
                     st = sa.ReadLine
                     If price(0) <> "" Then
                         smish = price(0)
                         kay3 = smish.Length
-                        smish = Right(smish, kay3 - 8)
+                        smish = Microsoft.VisualBasic.Right(smish, kay3 - 8)
                         Sand_List.Items.Add(smish)
                         If Shop_Make.Checked = True Then
                             Shopping_List.Recipe_List.Items.Add(smish)
@@ -491,14 +491,14 @@ Public Class Recipe_View
                         eri = another.ReadLine
                         price(cnt) = eri
                         cnt = cnt + 1
-                        dercc = Left(eri, 8)
+                        dercc = Microsoft.VisualBasic.Left(eri, 8)
                     Loop Until dercc = "This rec" Or eri Is Nothing
                     'Array for scanning-----------------------------------
                     eri = another.ReadLine
                     If price(0) <> "" Then
                         dercc = price(0)
                         kay23 = dercc.Length
-                        dercc = Right(dercc, kay23 - 8)
+                        dercc = Microsoft.VisualBasic.Right(dercc, kay23 - 8)
                         other_list.Items.Add(dercc)
                         If Shop_Make.Checked = True Then
                             Shopping_List.Recipe_List.Items.Add(dercc)
@@ -537,14 +537,14 @@ Public Class Recipe_View
                         snam = sauce.ReadLine
                         price(cnt) = snam
                         cnt = cnt + 1
-                        sneak = Left(snam, 8)
+                        sneak = Microsoft.VisualBasic.Left(snam, 8)
                     Loop Until sneak = "This rec" Or snam Is Nothing
                     'Array for scanning-----------------------------------
                     snam = sauce.ReadLine
                     If price(0) <> "" Then
                         sneak = price(0)
                         kay48 = sneak.Length
-                        sneak = Right(sneak, kay48 - 8)
+                        sneak = Microsoft.VisualBasic.Right(sneak, kay48 - 8)
                         Sauce_List.Items.Add(sneak)
                         If Shop_Make.Checked = True Then
                             Shopping_List.Recipe_List.Items.Add(sneak)
@@ -583,14 +583,14 @@ Public Class Recipe_View
                         snim = side.ReadLine
                         price(cnt) = snim
                         cnt = cnt + 1
-                        stinky = Left(snim, 8)
+                        stinky = Microsoft.VisualBasic.Left(snim, 8)
                     Loop Until stinky = "This rec" Or snim Is Nothing
                     'Array for scanning-----------------------------------
                     snim = side.ReadLine
                     If price(0) <> "" Then
                         stinky = price(0)
                         kay8 = stinky.Length
-                        stinky = Right(stinky, kay8 - 8)
+                        stinky = Microsoft.VisualBasic.Right(stinky, kay8 - 8)
                         Side_List.Items.Add(stinky)
                         If Shop_Make.Checked = True Then
                             Shopping_List.Recipe_List.Items.Add(stinky)
@@ -697,7 +697,7 @@ Err_Section:
                     file = appet.ReadLine
                     prende(fowl) = file
                     fowl = fowl + 1
-                    [lib] = Left(file, 8)
+                    [lib] = Microsoft.VisualBasic.Left(file, 8)
                 Loop Until [lib] = "This rec" Or file Is Nothing
                 ' The two lines after "ATTACHED PICTURE:" are taken as the paths for picture 1 and
                 ' picture 2, matching the layout of the template in SpecCode.
@@ -715,7 +715,7 @@ Err_Section:
                     pda = [lib].Length
                     ' This strip must stay the same as the one in Recipe_View_Load, since the key
                     ' built here is compared with the text that the load put in the list.
-                    [lib] = Right([lib], pda - 8)
+                    [lib] = Microsoft.VisualBasic.Right([lib], pda - 8)
                     ' This is an exact match on the name. If two records share a name, the first
                     ' one in the file is shown, because kay ends the outer loop.
                     If [lib] = line Then
@@ -826,7 +826,7 @@ Err_Section:
                     file = appet.ReadLine
                     prende(fowl) = file
                     fowl = fowl + 1
-                    [lib] = Left(file, 8)
+                    [lib] = Microsoft.VisualBasic.Left(file, 8)
                 Loop Until [lib] = "This rec" Or file Is Nothing
                 For z = 0 To fowl - 1 Step 1
                     If prende(z) = kcr Then
@@ -840,7 +840,7 @@ Err_Section:
                 If (prende(0) <> "") Then
                     [lib] = prende(0)
                     pda = [lib].Length
-                    [lib] = Right([lib], pda - 8)
+                    [lib] = Microsoft.VisualBasic.Right([lib], pda - 8)
                     If [lib] = line Then
                         For c = 0 To fowl - 1 Step 1
                             kate = kate + prende(c) + jer
@@ -906,7 +906,7 @@ Err_Section:
                     file = appet.ReadLine
                     prende(fowl) = file
                     fowl = fowl + 1
-                    [lib] = Left(file, 8)
+                    [lib] = Microsoft.VisualBasic.Left(file, 8)
                 Loop Until [lib] = "This rec" Or file Is Nothing
                 For z = 0 To fowl - 1 Step 1
                     If prende(z) = kcr Then
@@ -920,7 +920,7 @@ Err_Section:
                 If (prende(0) <> "") Then
                     [lib] = prende(0)
                     pda = [lib].Length
-                    [lib] = Right([lib], pda - 8)
+                    [lib] = Microsoft.VisualBasic.Right([lib], pda - 8)
                     If [lib] = line Then
                         For c = 0 To fowl - 1 Step 1
                             kate = kate + prende(c) + jer
@@ -986,7 +986,7 @@ Err_Section:
                     file = appet.ReadLine
                     prende(fowl) = file
                     fowl = fowl + 1
-                    [lib] = Left(file, 8)
+                    [lib] = Microsoft.VisualBasic.Left(file, 8)
                 Loop Until [lib] = "This rec" Or file Is Nothing
                 For z = 0 To fowl - 1 Step 1
                     If prende(z) = kcr Then
@@ -1000,7 +1000,7 @@ Err_Section:
                 If (prende(0) <> "") Then
                     [lib] = prende(0)
                     pda = [lib].Length
-                    [lib] = Right([lib], pda - 8)
+                    [lib] = Microsoft.VisualBasic.Right([lib], pda - 8)
                     If [lib] = line Then
                         For c = 0 To fowl - 1 Step 1
                             kate = kate + prende(c) + jer
@@ -1066,7 +1066,7 @@ Err_Section:
                     file = appet.ReadLine
                     prende(fowl) = file
                     fowl = fowl + 1
-                    [lib] = Left(file, 8)
+                    [lib] = Microsoft.VisualBasic.Left(file, 8)
                 Loop Until [lib] = "This rec" Or file Is Nothing
                 For z = 0 To fowl - 1 Step 1
                     If prende(z) = kcr Then
@@ -1080,7 +1080,7 @@ Err_Section:
                 If (prende(0) <> "") Then
                     [lib] = prende(0)
                     pda = [lib].Length
-                    [lib] = Right([lib], pda - 8)
+                    [lib] = Microsoft.VisualBasic.Right([lib], pda - 8)
                     If [lib] = line Then
                         For c = 0 To fowl - 1 Step 1
                             kate = kate + prende(c) + jer
@@ -1146,7 +1146,7 @@ Err_Section:
                     file = appet.ReadLine
                     prende(fowl) = file
                     fowl = fowl + 1
-                    [lib] = Left(file, 8)
+                    [lib] = Microsoft.VisualBasic.Left(file, 8)
                 Loop Until [lib] = "This rec" Or file Is Nothing
                 For z = 0 To fowl - 1 Step 1
                     If prende(z) = kcr Then
@@ -1160,7 +1160,7 @@ Err_Section:
                 If (prende(0) <> "") Then
                     [lib] = prende(0)
                     pda = [lib].Length
-                    [lib] = Right([lib], pda - 8)
+                    [lib] = Microsoft.VisualBasic.Right([lib], pda - 8)
                     If [lib] = line Then
                         For c = 0 To fowl - 1 Step 1
                             kate = kate + prende(c) + jer
@@ -1226,7 +1226,7 @@ Err_Section:
                     file = appet.ReadLine
                     prende(fowl) = file
                     fowl = fowl + 1
-                    [lib] = Left(file, 8)
+                    [lib] = Microsoft.VisualBasic.Left(file, 8)
                 Loop Until [lib] = "This rec" Or file Is Nothing
                 For z = 0 To fowl - 1 Step 1
                     If prende(z) = kcr Then
@@ -1240,7 +1240,7 @@ Err_Section:
                 If (prende(0) <> "") Then
                     [lib] = prende(0)
                     pda = [lib].Length
-                    [lib] = Right([lib], pda - 8)
+                    [lib] = Microsoft.VisualBasic.Right([lib], pda - 8)
                     If [lib] = line Then
                         For c = 0 To fowl - 1 Step 1
                             kate = kate + prende(c) + jer
@@ -1344,7 +1344,7 @@ Err_trap:
                     file = appet.ReadLine
                     prende(fowl) = file
                     fowl = fowl + 1
-                    [lib] = Left(file, 8)
+                    [lib] = Microsoft.VisualBasic.Left(file, 8)
                 Loop Until [lib] = "This rec" Or file Is Nothing
                 For z = 0 To fowl - 1 Step 1
                     If prende(z) = kcr Then
@@ -1358,7 +1358,7 @@ Err_trap:
                 If (prende(0) <> "") Then
                     [lib] = prende(0)
                     pda = [lib].Length
-                    [lib] = Right([lib], pda - 8)
+                    [lib] = Microsoft.VisualBasic.Right([lib], pda - 8)
                     If [lib] = line Then
                         For c = 0 To fowl - 1 Step 1
                             kate = kate + prende(c) + jer
@@ -1422,7 +1422,7 @@ Err_trap:
                     file = appet.ReadLine
                     prende(fowl) = file
                     fowl = fowl + 1
-                    [lib] = Left(file, 8)
+                    [lib] = Microsoft.VisualBasic.Left(file, 8)
                 Loop Until [lib] = "This rec" Or file Is Nothing
                 For z = 0 To fowl - 1 Step 1
                     If prende(z) = kcr Then
@@ -1436,7 +1436,7 @@ Err_trap:
                 If (prende(0) <> "") Then
                     [lib] = prende(0)
                     pda = [lib].Length
-                    [lib] = Right([lib], pda - 8)
+                    [lib] = Microsoft.VisualBasic.Right([lib], pda - 8)
                     If [lib] = line Then
                         For c = 0 To fowl - 1 Step 1
                             kate = kate + prende(c) + jer
@@ -1684,7 +1684,7 @@ local_err:
                     file = appet.ReadLine
                     prende(fowl) = file
                     fowl = fowl + 1
-                    [lib] = Left(file, 8)
+                    [lib] = Microsoft.VisualBasic.Left(file, 8)
                 Loop Until [lib] = "This rec" Or file Is Nothing
                 For z = 0 To fowl - 1 Step 1
                     If prende(z) = kcr Then
@@ -1698,7 +1698,7 @@ local_err:
                 If (prende(0) <> "") Then
                     [lib] = prende(0)
                     pda = [lib].Length
-                    [lib] = Right([lib], pda - 8)
+                    [lib] = Microsoft.VisualBasic.Right([lib], pda - 8)
                     If [lib] = line Then
                         For c = 0 To fowl - 1 Step 1
                             kate = kate + prende(c) + jer
