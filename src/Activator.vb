@@ -17,7 +17,7 @@ Public Class Activator
         On Error GoTo submit
 
         Dim vbCrLf As String = Constants.vbCrLf
-        My.Computer.FileSystem.WriteAllText(My.Application.Info.DirectoryPath + "\RECIPES\registernfo.nfo", "COMPANY: " + companyname.Text + vbCrLf + "ACTIVATION KEY: " + activecode.Text, True)
+        My.Computer.FileSystem.WriteAllText(My.Application.Info.DirectoryPath + "\Recipes\registernfo.nfo", "COMPANY: " + companyname.Text + vbCrLf + "ACTIVATION KEY: " + activecode.Text, True)
         ProgressBar1.Value = 100
         Dim ipName(25) As String
         Dim ipAddress(25) As String

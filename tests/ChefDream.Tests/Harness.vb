@@ -10,6 +10,9 @@ Public MustInherit Class FormTest
     Protected Shared ReadOnly AppDir As String = My.Application.Info.DirectoryPath
     Protected Shared ReadOnly RecipesDir As String = Path.Combine(AppDir, "Recipes")
     Protected Shared ReadOnly ExportsDir As String = Path.Combine(RecipesDir, "Exports")
+    Protected Shared ReadOnly StubsDir As String = Path.GetFullPath(Path.Combine(AppDir, "..", "..", "..", "..", "..", "stubs"))
+    Private Shared ReadOnly MailDir As String = Path.Combine(StubsDir, ".run", "mail")
+    Private Shared OldMail As New HashSet(Of String)
 
     ''' <summary>"title: text" of each dialog answered since the last call to Answer.</summary>
     Protected Shared Seen As New List(Of String)
@@ -20,6 +23,8 @@ Public MustInherit Class FormTest
     Public Sub FreshRecipes()
         If Directory.Exists(RecipesDir) Then Directory.Delete(RecipesDir, True)
         Directory.CreateDirectory(ExportsDir)
+        Directory.CreateDirectory(MailDir)
+        OldMail = New HashSet(Of String)(Directory.GetFiles(MailDir))
         Answer()
     End Sub
 
@@ -72,6 +77,24 @@ Public MustInherit Class FormTest
     Protected Shared Function LastSeen() As String
         Return If(Seen.Count = 0, "", Seen(Seen.Count - 1))
     End Function
+
+    ''' <summary>The messages the mail stand-in received during this test, as received.</summary>
+    Protected Shared Function ReceivedMail() As String()
+        Return Directory.GetFiles(MailDir, "*.eml").Where(Function(f) Not OldMail.Contains(f)).OrderBy(Function(f) f).Select(Function(f) File.ReadAllText(f)).ToArray()
+    End Function
+
+    ''' <summary>Runs the action with the mail stand-in stopped, then starts it again.</summary>
+    Protected Shared Sub WithoutMailServer(ByVal action As Action)
+        Dim server As Process = Process.GetProcessById(CInt(File.ReadAllText(Path.Combine(StubsDir, ".run", "smtp.pid"))))
+        server.Kill()
+        server.WaitForExit()
+        Try
+            action()
+        Finally
+            Dim setup As New ProcessStartInfo("bash", "'" & Path.Combine(StubsDir, "setup") & "' start") With {.UseShellExecute = False}
+            Process.Start(setup).WaitForExit()
+        End Try
+    End Sub
 
     ''' <summary>Shows a form as the program does and lets its Load run.</summary>
     Protected Shared Sub Open(ByVal f As Form)
