@@ -13,6 +13,8 @@ Public MustInherit Class FormTest
     Protected Shared ReadOnly StubsDir As String = Path.GetFullPath(Path.Combine(AppDir, "..", "..", "..", "..", "..", "stubs"))
     Private Shared ReadOnly MailDir As String = Path.Combine(StubsDir, ".run", "mail")
     Private Shared OldMail As New HashSet(Of String)
+    Private Shared ReadOnly StartLog As String = Path.Combine(StubsDir, ".run", "started.log")
+    Private Shared OldStarts As Integer
 
     ''' <summary>"title: text" of each dialog answered since the last call to Answer.</summary>
     Protected Shared Seen As New List(Of String)
@@ -25,6 +27,7 @@ Public MustInherit Class FormTest
         Directory.CreateDirectory(ExportsDir)
         Directory.CreateDirectory(MailDir)
         OldMail = New HashSet(Of String)(Directory.GetFiles(MailDir))
+        OldStarts = If(File.Exists(StartLog), File.ReadAllLines(StartLog).Length, 0)
         Answer()
     End Sub
 
@@ -81,6 +84,40 @@ Public MustInherit Class FormTest
     ''' <summary>The messages the mail stand-in received during this test, as received.</summary>
     Protected Shared Function ReceivedMail() As String()
         Return Directory.GetFiles(MailDir, "*.eml").Where(Function(f) Not OldMail.Contains(f)).OrderBy(Function(f) f).Select(Function(f) File.ReadAllText(f)).ToArray()
+    End Function
+
+    Protected Const Dashes As String = "--------------------------------------------"
+
+    ''' <summary>
+    ''' One recipe record in the layout the program reads (see README): the title line with its
+    ''' 8-character prefix, ten header lines, the ingredients, the directions, the picture block
+    ''' and the saved line with its closing dashes.
+    ''' </summary>
+    Protected Shared Function Record(ByVal name As String, ByVal picture1 As String, ParamArray ingredients() As String) As String()
+        Dim lines As New List(Of String) From {"Recipe: " & name}
+        For i As Integer = 1 To 10
+            lines.Add("Header line " & i)
+        Next
+        lines.Add("INGREDIENTS :  ")
+        lines.AddRange(ingredients)
+        lines.AddRange({Dashes, "DIRECTIONS : ", "Cook " & name & " slowly.", Dashes, "ATTACHED PICTURE:", picture1, "Double-click to set picture 2"})
+        lines.AddRange({Dashes, "This recipe was saved on 12/01/2026", Dashes})
+        Return lines.ToArray()
+    End Function
+
+    ''' <summary>Writes a category file: its two header lines, then the records.</summary>
+    Protected Shared Sub WriteCategory(ByVal fileName As String, ParamArray records()() As String)
+        Dim lines As New List(Of String) From {"TEST RECIPE BOOKLET", "----------------------------------------"}
+        For Each r As String() In records
+            lines.AddRange(r)
+        Next
+        File.WriteAllLines(Path.Combine(RecipesDir, fileName), lines)
+    End Sub
+
+    ''' <summary>The lines the Calculator and Wordpad stand-ins recorded during this test.</summary>
+    Protected Shared Function StartedStandIns() As String()
+        If Not File.Exists(StartLog) Then Return New String() {}
+        Return File.ReadAllLines(StartLog).Skip(OldStarts).ToArray()
     End Function
 
     ''' <summary>Runs the action with the mail stand-in stopped, then starts it again.</summary>

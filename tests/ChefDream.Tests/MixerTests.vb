@@ -32,4 +32,12 @@ Public Class MixerTests
         Assert.That(LastSeen(), Does.StartWith("Error Occurred: An error occurred while making your suggestion"))
         Assert.That(ReceivedMail(), [Is].Empty)
     End Sub
+
+    <Test>
+    Public Sub Open_calculator_starts_calc_exe()
+        OpenMixer()
+        Click(Mixer.Show_Calc)
+        WaitFor(Function() StartedStandIns().Length > 0)
+        Assert.That(StartedStandIns(), [Is].EqualTo({"calc.exe started "}))
+    End Sub
 End Class
