@@ -144,9 +144,9 @@ Public MustInherit Class FormTest
         Application.DoEvents()
     End Sub
 
-    ''' <summary>Raises a control's Click or DoubleClick as a person's mouse would.</summary>
+    ''' <summary>Raises a control's event (Click, DoubleClick, Scroll) as a person's mouse would.</summary>
     Protected Shared Sub Raise(ByVal c As Control, ByVal eventName As String)
-        GetType(Control).GetMethod("On" & eventName, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, New Object() {EventArgs.Empty})
+        c.GetType().GetMethod("On" & eventName, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, New Object() {EventArgs.Empty})
         Application.DoEvents()
     End Sub
 
