@@ -45,7 +45,7 @@ Public Class Custom_List
         current_file_name = 1
         ' FileExists returns False (equal to 0) for the first free number, so gaps are reused
         ' first: with files 1 and 3 present, the list goes to 2.
-        Do Until My.Computer.FileSystem.FileExists(My.Application.Info.DirectoryPath & "\Recipes\Exports\" & "Custom shopping List - " & current_file_name & ".slf") = 0
+        Do Until My.Computer.FileSystem.FileExists(My.Application.Info.DirectoryPath & "\Recipes\Exports\" & "Custom shopping list - " & current_file_name & ".slf") = 0
             current_file_name = current_file_name + 1
             If current_file_name > 1000 Then Exit Do
         Loop

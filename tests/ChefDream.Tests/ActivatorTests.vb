@@ -23,4 +23,39 @@ Public Class ActivatorTests
         Assert.That(mail, Does.Contain("To: licensing@vendor.example"))
         Assert.That(mail, Does.Contain("Company Name: Test Kitchen" & vbCrLf & "License Key: KEY-1"))
     End Sub
+
+    <Test>
+    Public Sub Double_click_sets_company_and_key_and_asks_again_when_empty()
+        OpenActivator()
+        Answer("", "Other Kitchen")
+        Raise(Activator.companyname, "DoubleClick")
+        Assert.That(Seen.Count, [Is].EqualTo(2))
+        Assert.That(Activator.companyname.Text, [Is].EqualTo("Other Kitchen"))
+        Answer("KEY-2")
+        Raise(Activator.activecode, "DoubleClick")
+        Assert.That(Activator.activecode.Text, [Is].EqualTo("KEY-2"))
+    End Sub
+
+    <Test>
+    Public Sub Activation_code_is_refused_for_a_key_without_parts()
+        OpenActivator()
+        Answer("OK")
+        Click(Activator.enter2code)
+        Assert.That(LastSeen(), Does.StartWith("Invalid License Information: "))
+        Assert.That(Seen.Count, [Is].EqualTo(1))
+    End Sub
+
+    <Test>
+    Public Sub Activation_code_is_refused_for_a_key_that_fails_the_octet_rules()
+        File.WriteAllLines(Path.Combine(RecipesDir, "system_chefsdream.sys"), {"Test Kitchen", "KEY-1"})
+        OpenActivator()
+        Activator.activecode.Text = "ABCDE~FGHIJ~KLMNO~PQRST~UVWXY~ZABCD~EFGHI"
+        Answer("OK")
+        Click(Activator.enter2code)
+        Assert.That(LastSeen(), Does.StartWith("Invalid License Key: Your license key is invalid. Reverting to demo mode"))
+        Assert.That(Seen.Count, [Is].EqualTo(1))
+        Assert.That(Activator.LICENSE_PASS.Text, [Is].EqualTo("FALSE"))
+        Assert.That(File.ReadAllLines(Path.Combine(RecipesDir, "system_chefsdream.sys")), [Is].EqualTo({"Test Kitchen", "KEY-1"}))
+        Assert.That(Activator.enter2code.Visible)
+    End Sub
 End Class

@@ -43,7 +43,8 @@ Public MustInherit Class FormTest
 
     ''' <summary>
     ''' Queues the replies for the next dialogs, one each, in order: a button's text for a message
-    ''' box ("OK", "Yes", "No", "Cancel"), the text to type for an input box, or Nothing to cancel
+    ''' box ("OK", "Yes", "No", "Cancel"), the text to type for an input box or the path for a file
+    ''' dialog, or Nothing to cancel
     ''' an input box. A dialog with no reply left is cancelled.
     ''' </summary>
     Protected Shared Sub Answer(ParamArray replies() As String)
@@ -59,7 +60,9 @@ Public MustInherit Class FormTest
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
             If Not f.Modal OrElse f.Disposing OrElse f.IsDisposed OrElse Not f.Visible Then Continue For
             Dim reply As String = If(Pending.Count > 0, Pending.Dequeue(), "Cancel")
-            Dim box As TextBox = f.Controls.OfType(Of TextBox)().FirstOrDefault()
+            ' An input box has a TextBox; a file dialog has the file name in its one editable ComboBox.
+            Dim box As Control = f.Controls.OfType(Of TextBox)().FirstOrDefault()
+            If box Is Nothing Then box = f.Controls.OfType(Of ComboBox)().FirstOrDefault(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown)
             Dim field As FieldInfo = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
             If field IsNot Nothing Then
                 Seen.Add(f.Text & ": " & CStr(field.GetValue(f)))
@@ -68,7 +71,7 @@ Public MustInherit Class FormTest
             End If
             If box IsNot Nothing Then
                 If reply IsNot Nothing Then box.Text = reply
-                reply = If(reply Is Nothing, "Cancel", "OK")
+                reply = If(reply Is Nothing, "Cancel", If(TypeOf box Is TextBox, "OK", "Open"))
             End If
             Dim button As Button = f.Controls.OfType(Of Button)().FirstOrDefault(Function(b) b.Text.Replace("&", "") = reply)
             If button Is Nothing Then button = f.Controls.OfType(Of Button)().Last()
@@ -137,6 +140,12 @@ Public MustInherit Class FormTest
     Protected Shared Sub Open(ByVal f As Form)
         f.Show()
         Application.DoEvents()
+    End Sub
+
+    ''' <summary>Writes a two-line (demo) registration and opens the main screen on it.</summary>
+    Protected Shared Sub OpenCounter()
+        File.WriteAllLines(Path.Combine(RecipesDir, "system_chefsdream.sys"), {"Test Kitchen", "KEY-1"})
+        Open(Counter)
     End Sub
 
     Protected Shared Sub Click(ByVal b As Button)

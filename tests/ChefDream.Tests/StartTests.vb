@@ -65,8 +65,7 @@ Public Class StartTests
 
     <Test>
     Public Sub Main_screen_with_two_lines_is_demo()
-        File.WriteAllLines(SysFile, {"Test Kitchen", "KEY-1"})
-        Open(Counter)
+        OpenCounter()
         Assert.That(Counter.reg_comp.Text, [Is].EqualTo("Test Kitchen"))
         Assert.That(Counter.Active_code.Text, [Is].EqualTo("KEY-1"))
         Assert.That(Counter.ACTIVE2.Text, [Is].EqualTo("Sit Time:"))
@@ -85,8 +84,7 @@ Public Class StartTests
 
     <Test>
     Public Sub Main_screen_buttons_open_their_forms()
-        File.WriteAllLines(SysFile, {"Test Kitchen", "KEY-1"})
-        Open(Counter)
+        OpenCounter()
         Answer("OK")
         Click(Counter.Mix_Master)
         Assert.That(IsOpen("Mixer"))
