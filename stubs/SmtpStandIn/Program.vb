@@ -35,7 +35,6 @@ Module Program
         Dim reader As New StreamReader(stream)
         Dim writer As New StreamWriter(stream) With {.NewLine = vbCrLf, .AutoFlush = True}
         Dim secure As Boolean = False
-        Dim recipients As New List(Of String)
         Try
             writer.WriteLine("220 localhost SMTP stand-in ready")
             Do
@@ -69,11 +68,7 @@ Module Program
                             reader.ReadLine()
                         End If
                         writer.WriteLine("235 Authentication successful")
-                    Case "MAIL"
-                        recipients.Clear()
-                        writer.WriteLine("250 OK")
-                    Case "RCPT"
-                        recipients.Add(line.Substring(line.IndexOf(":"c) + 1).Trim())
+                    Case "MAIL", "RCPT", "RSET", "NOOP"
                         writer.WriteLine("250 OK")
                     Case "DATA"
                         writer.WriteLine("354 End data with <CR><LF>.<CR><LF>")
@@ -86,11 +81,6 @@ Module Program
                         Loop
                         Save(message.ToString())
                         writer.WriteLine("250 OK: queued")
-                    Case "RSET"
-                        recipients.Clear()
-                        writer.WriteLine("250 OK")
-                    Case "NOOP"
-                        writer.WriteLine("250 OK")
                     Case "QUIT"
                         writer.WriteLine("221 Bye")
                         Exit Do

@@ -44,8 +44,8 @@ Public MustInherit Class FormTest
     ''' <summary>
     ''' Queues the replies for the next dialogs, one each, in order: a button's text for a message
     ''' box ("OK", "Yes", "No", "Cancel"), the text to type for an input box or the path for a file
-    ''' dialog, or Nothing to cancel
-    ''' an input box. A dialog with no reply left is cancelled.
+    ''' dialog, or Nothing to cancel an input box or a file dialog. A dialog with no reply left is
+    ''' cancelled.
     ''' </summary>
     Protected Shared Sub Answer(ParamArray replies() As String)
         Seen.Clear()
