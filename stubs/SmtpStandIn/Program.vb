@@ -94,12 +94,9 @@ Module Program
         client.Close()
     End Sub
 
-    ' The file is written under another name first and then renamed, so a reader never sees half
-    ' a message.
+    ' The file is complete before the client hears 250, so a sender that has returned finds it.
     Private Sub Save(ByVal message As String)
         Dim number As Integer = Interlocked.Increment(Count)
-        Dim name As String = Path.Combine(MailFolder, Date.Now.ToString("yyyyMMdd-HHmmss-fff") & "-" & number & ".eml")
-        File.WriteAllText(name & ".part", message)
-        File.Move(name & ".part", name)
+        File.WriteAllText(Path.Combine(MailFolder, Date.Now.ToString("yyyyMMdd-HHmmss-fff") & "-" & number & ".eml"), message)
     End Sub
 End Module
