@@ -47,7 +47,7 @@ Public Class ActivatorTests
 
     <Test>
     Public Sub Activation_code_is_refused_for_a_key_that_fails_the_octet_rules()
-        File.WriteAllLines(Path.Combine(RecipesDir, "system_chefsdream.sys"), {"Test Kitchen", "KEY-1"})
+        File.WriteAllLines(SysFile, {"Test Kitchen", "KEY-1"})
         OpenActivator()
         Activator.activecode.Text = "ABCDE~FGHIJ~KLMNO~PQRST~UVWXY~ZABCD~EFGHI"
         Answer("OK")
@@ -55,7 +55,7 @@ Public Class ActivatorTests
         Assert.That(LastSeen(), Does.StartWith("Invalid License Key: Your license key is invalid. Reverting to demo mode"))
         Assert.That(Seen.Count, [Is].EqualTo(1))
         Assert.That(Activator.LICENSE_PASS.Text, [Is].EqualTo("FALSE"))
-        Assert.That(File.ReadAllLines(Path.Combine(RecipesDir, "system_chefsdream.sys")), [Is].EqualTo({"Test Kitchen", "KEY-1"}))
+        Assert.That(File.ReadAllLines(SysFile), [Is].EqualTo({"Test Kitchen", "KEY-1"}))
         Assert.That(Activator.enter2code.Visible)
     End Sub
 End Class

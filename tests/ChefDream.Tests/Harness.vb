@@ -10,6 +10,7 @@ Public MustInherit Class FormTest
     Protected Shared ReadOnly AppDir As String = My.Application.Info.DirectoryPath
     Protected Shared ReadOnly RecipesDir As String = Path.Combine(AppDir, "Recipes")
     Protected Shared ReadOnly ExportsDir As String = Path.Combine(RecipesDir, "Exports")
+    Protected Shared ReadOnly SysFile As String = Path.Combine(RecipesDir, "system_chefsdream.sys")
     Protected Shared ReadOnly StubsDir As String = Path.GetFullPath(Path.Combine(AppDir, "..", "..", "..", "..", "..", "stubs"))
     Private Shared ReadOnly MailDir As String = Path.Combine(StubsDir, ".run", "mail")
     Private Shared OldMail As New HashSet(Of String)
@@ -144,7 +145,7 @@ Public MustInherit Class FormTest
 
     ''' <summary>Writes a two-line (demo) registration and opens the main screen on it.</summary>
     Protected Shared Sub OpenCounter()
-        File.WriteAllLines(Path.Combine(RecipesDir, "system_chefsdream.sys"), {"Test Kitchen", "KEY-1"})
+        File.WriteAllLines(SysFile, {"Test Kitchen", "KEY-1"})
         Open(Counter)
     End Sub
 

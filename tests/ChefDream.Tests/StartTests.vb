@@ -4,8 +4,6 @@ Imports System.IO
 Public Class StartTests
     Inherits FormTest
 
-    Private Shared ReadOnly SysFile As String = Path.Combine(RecipesDir, "system_chefsdream.sys")
-
     <Test>
     Public Sub Splash_opens_configuration_editor_when_Recipes_is_missing()
         Directory.Delete(RecipesDir, True)
