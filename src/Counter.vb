@@ -36,12 +36,16 @@ Load_Err:
     End Sub
 
     ''' <summary>
-    ''' With Shop_Make checked, Recipe_View fills Shopping_List while it loads and then closes
-    ''' itself. It shows Shopping_List only when a side recipe exists, so it is shown here too.
+    ''' With Shop_Make checked, a Recipe_View of its own fills Shopping_List while it loads and
+    ''' then closes itself, so an open Recipe Viewer stays as it is. An open Shopping_List is closed
+    ''' first so that a fresh one is filled. Recipe_View shows Shopping_List only when a side recipe
+    ''' exists, so it is shown here too.
     ''' </summary>
     Private Sub Shopping_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Shopping.Click
-        Recipe_View.Shop_Make.Checked = True
-        Recipe_View.Show()
+        Dim list_maker As New Recipe_View
+        If Shopping_List.Visible Then Shopping_List.Close()
+        list_maker.Shop_Make.Checked = True
+        list_maker.Show()
         Shopping_List.Show()
     End Sub
 

@@ -8,16 +8,16 @@ Public Class ShoppingTests
     Inherits FormTest
 
     ''' <summary>
-    ''' Writes recipes into two categories (the viewer makes the other files first), opens the
-    ''' Shopping List from Counter, ticks Zesty Dip and Pot Roast and scans them.
+    ''' Writes recipes into two categories (the viewer makes the other files first and stays open),
+    ''' clicks Shopping List on Counter twice, ticks Zesty Dip and Pot Roast and scans them.
     ''' </summary>
     Private Shared Sub ScanTwoDishes()
         Open(Recipe_View)
-        Recipe_View.Close()
         WriteCategory("APPETIZER.txt", Record("Bean Salsa", "Double-click to set picture 1", "1 can black beans"),
                       Record("Zesty Dip", "Double-click to set picture 1", "2 cups sour cream", "1 tbsp dried chives"))
         WriteCategory("CROCK POT.txt", Record("Pot Roast", "Double-click to set picture 1", "3 lbs beef chuck"))
         OpenCounter()
+        Click(Counter.Shopping)
         Click(Counter.Shopping)
         Dim dishes As CheckedListBox = Shopping_List.Recipe_List
         dishes.SetItemChecked(dishes.Items.IndexOf("Zesty Dip"), True)
@@ -31,6 +31,8 @@ Public Class ShoppingTests
         Assert.That(IsOpen("Shopping_List"))
         Assert.That(Items(Shopping_List.Recipe_List).Take(5), [Is].EqualTo({"-------APPETIZERS-------", "Bean Salsa", "Zesty Dip", "-------DESSERTS-------", "-------CROCK POT-------"}))
         Assert.That(Items(Shopping_List.Recipe_List).Last(), [Is].EqualTo("-------SIDE-------"))
+        Assert.That(Items(Shopping_List.Recipe_List), [Is].Unique)
+        Assert.That(IsOpen("Recipe_View") AndAlso Not Recipe_View.Shop_Make.Checked)
         Assert.That(Items(Shopping_List.Ingred_list).Where(Function(i) Not i.StartsWith("-----")),
                     [Is].EqualTo({"Ingredient List for : Zesty Dip", "2 cups sour cream", "1 tbsp dried chives", "Ingredient List for : Pot Roast", "3 lbs beef chuck"}))
     End Sub
