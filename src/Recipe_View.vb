@@ -1480,9 +1480,9 @@ Err_trap:
     Private Sub Import_Recipe_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Import_Recipe.Click
         'This button Imports your recipe to the converter
         On Error GoTo local_err
-        ' Overwrites ImportMediary.txt on every click.
-        Dim porter As New StreamWriter(My.Application.Info.DirectoryPath + "\ImportMediary.txt")
         If Recipe.Text <> "" Then
+            ' Overwrites ImportMediary.txt on every import.
+            Dim porter As New StreamWriter(My.Application.Info.DirectoryPath + "\ImportMediary.txt")
             porter.WriteLine(Recipe.Text)
             porter.Flush()
             porter.Close()

@@ -93,11 +93,15 @@ Public Class RecipeViewTests
     <Test>
     Public Sub Import_without_a_recipe_says_it_is_missing()
         Activated()
-        Open(Recipe_View)
+        OpenWithRecipes()
         Answer("OK")
         Click(Recipe_View.Import_Recipe)
         Assert.That(LastSeen(), Does.StartWith("Missing recipe contents,...:"))
         Assert.That(IsOpen("Converter"), [Is].False)
+        Show(Recipe_View.App_List, "Zesty Dip")
+        Answer("OK")
+        Click(Recipe_View.Import_Recipe)
+        Assert.That(Items(Converter.Item), [Is].EqualTo({"sour cream", "dried chives"}))
     End Sub
 
     <Test>
