@@ -60,7 +60,7 @@ Public MustInherit Class FormTest
     Private Shared Sub Ticker_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Ticker.Tick
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
             If Not f.Modal OrElse f.Disposing OrElse f.IsDisposed OrElse Not f.Visible Then Continue For
-            Dim reply As String = If(Pending.Count > 0, Pending.Dequeue(), "Cancel")
+            Dim reply As String = If(Pending.Count > 0, Pending.Dequeue(), Nothing)
             ' An input box has a TextBox; a file dialog has the file name in its one editable ComboBox.
             Dim box As Control = f.Controls.OfType(Of TextBox)().FirstOrDefault()
             If box Is Nothing Then box = f.Controls.OfType(Of ComboBox)().FirstOrDefault(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown)
