@@ -26,7 +26,7 @@ Public Class Converter
         m = InputBox("Please enter the name of the ingredient.", "Ingredient Name...")
         q = InputBox("Please enter the quantity in decimal format. 3/4 = 0.75 or 1/8 = 0.125 or 1/3 = 0.333 or 1/16 =.0625", "Quantity of : " & m)
         strResponses = "Please enter the unit by selecting from the following options: " & l & l & "  1 - Tablespoon ; 2 - Teaspoon ; 3 - Ounce ; 4 - Cups ; 5 - Pinch ; 6 - Quarts ; 7 - Grams ; 8 - Other" & l & " Please select a numbered option to define your measurement type."
-        n = InputBox(strResponses)
+        n = Val(InputBox(strResponses))
         If n = 8 Then
             Other = InputBox("Define the (other) unit: ", "Other measurement type....")
         End If
@@ -50,7 +50,7 @@ Public Class Converter
                 Measurement.Items.Add("Quarts")
             Case 7
                 Measurement.Items.Add("Grams")
-            Case 8
+            Case Else
                 Measurement.Items.Add(Other)
         End Select
 
@@ -76,9 +76,9 @@ Public Class Converter
             total = ((Val(Amount.Items(k))) * (Val(New_Yld.Text))) / (Val(Orig_YLD.Text))
             Converted.Items.Add(total)
         Next k
-        ' This keeps the slider in step with a typed yield. Setting Value from code does not raise
-        ' Scroll, so this does not loop back into TrackBar1_Scroll.
-        TrackBar1.Value = New_Yld.Text
+        ' This keeps the slider in step with a typed yield, as far as its range goes. Setting Value
+        ' from code does not raise Scroll, so this does not loop back into TrackBar1_Scroll.
+        TrackBar1.Value = Math.Max(TrackBar1.Minimum, Math.Min(TrackBar1.Maximum, Val(New_Yld.Text)))
     End Sub
 
     Private Sub ExportRecipe_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExportRecipe.Click
@@ -97,10 +97,11 @@ Public Class Converter
             Dim arrayOpt() As String
 
             Dish_N = InputBox("Please enter the name of this dish", "Dish Name", dishtitle_text.Text)
+            If Dish_N = "" Then Exit Sub
             ' The file name is the second piece after splitting on " : ", e.g. "Soup : Tomato :
-            ' Hot" writes Tomato.txt.
+            ' Hot" writes Tomato.txt; a name without " : " is taken whole.
             arrayOpt = Split(Dish_N, " : ")
-            Pather = My.Application.Info.DirectoryPath & "\Recipes\Exports\" & arrayOpt(1) & ".txt"
+            Pather = My.Application.Info.DirectoryPath & "\Recipes\Exports\" & arrayOpt(Math.Min(1, UBound(arrayOpt))) & ".txt"
             'Put the listboxes in files
             ' To write to files
             x = New System.IO.StreamWriter(Pather)

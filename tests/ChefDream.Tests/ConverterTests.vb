@@ -28,6 +28,11 @@ Public Class ConverterTests
         Assert.That(Items(Converter.Amount), [Is].EqualTo({"2", "3"}))
         Assert.That(Items(Converter.Measurement), [Is].EqualTo({"Cups", "pinches"}))
         Assert.That(Seen(6), Does.StartWith("Other measurement type....: Define the (other) unit"))
+        ' A unit outside 1 to 8, or a cancelled unit prompt, still gives the row its (empty) unit.
+        Answer("salt", "1", "9", "pepper", "1")
+        Click(Converter.Add_ingredient)
+        Click(Converter.Add_ingredient)
+        Assert.That(Items(Converter.Measurement), [Is].EqualTo({"Cups", "pinches", "", ""}))
     End Sub
 
     <Test>
@@ -54,6 +59,14 @@ Public Class ConverterTests
         Raise(Converter.TrackBar1, "Scroll")
         Assert.That(Converter.New_Yld.Text, [Is].EqualTo("2"))
         Assert.That(Items(Converter.Converted), [Is].EqualTo({"1", "1.5"}))
+        ' A yield past the slider's end moves it to that end; a cancelled prompt to its start.
+        Answer("20000")
+        Raise(Converter.New_Yld, "DoubleClick")
+        Assert.That(Items(Converter.Converted), [Is].EqualTo({"10000", "15000"}))
+        Assert.That(Converter.TrackBar1.Value, [Is].EqualTo(10000))
+        Answer()
+        Raise(Converter.New_Yld, "DoubleClick")
+        Assert.That(Converter.TrackBar1.Value, [Is].EqualTo(1))
     End Sub
 
     <Test>
@@ -70,6 +83,15 @@ Public Class ConverterTests
         Assert.That(lines, Has.Member("Ingredient Name: flour;     Amount : 2  Cups"))
         Assert.That(lines, Has.Member("Converted Quantities Yielding : 10"))
         Assert.That(lines, Has.Member("Ingredient Name: love;     Amount : 7.5  pinches"))
+        ' A name without " : " (as an imported recipe's "Recipe: Name") names the file whole; a
+        ' cancelled name prompt exports nothing.
+        Answer("Tomato Soup", "No")
+        Click(Converter.ExportRecipe)
+        Assert.That(File.Exists(Path.Combine(ExportsDir, "Tomato Soup.txt")))
+        Answer()
+        Click(Converter.ExportRecipe)
+        Assert.That(Seen, Has.Count.EqualTo(1))
+        Assert.That(Directory.GetFiles(ExportsDir), Has.Length.EqualTo(2))
     End Sub
 
     <Test>
