@@ -175,7 +175,7 @@ Public Class Mixer
             ElseIf UCase(measure1.Text) = "TEASPOONS" And UCase(measure2.Text) = "CUPS" Then
                 notes.Text = "Tea to Cups"
                 Calc_Units.Text = Val(Units.Text) / 3
-                Calc_Units.Text = Val(Calc_Units.Text) / 16
+                Calc_Units.Text = CDbl(Calc_Units.Text) / 16
             ElseIf UCase(measure1.Text) = "OUNCES" And UCase(measure2.Text) = "TEASPOONS" Then
                 notes.Text = "Ounces to Tea"
                 Calc_Units.Text = Val(Units.Text) * 6
@@ -207,30 +207,30 @@ Public Class Mixer
                 ' repaints. A click already queued can also run its handler before this branch
                 ' finishes.
                 My.Application.DoEvents()
-                Calc_Units.Text = Val(Calc_Units.Text) / 3
+                Calc_Units.Text = CDbl(Calc_Units.Text) / 3
                 My.Application.DoEvents()
-                Calc_Units.Text = Val(Calc_Units.Text) / 16
+                Calc_Units.Text = CDbl(Calc_Units.Text) / 16
                 My.Application.DoEvents()
             ElseIf UCase(measure1.Text) = "DASH" And UCase(measure2.Text) = "TABLESPOONS" Then
                 notes.Text = "Dash to Cups"
                 Calc_Units.Text = Val(Units.Text) * 0.125
                 My.Application.DoEvents()
-                Calc_Units.Text = Val(Calc_Units.Text) / 3
+                Calc_Units.Text = CDbl(Calc_Units.Text) / 3
                 My.Application.DoEvents()
             ElseIf UCase(measure1.Text) = "SMIDGEON" And UCase(measure2.Text) = "TABLESPOONS" Then
                 notes.Text = "Smidgeon to Cups"
                 ' Example: 1 smidgeon * 0.03125 = 0.03125, then / 3 ≈ 0.0104 tablespoons.
                 Calc_Units.Text = Val(Units.Text) * 0.03125
                 My.Application.DoEvents()
-                Calc_Units.Text = Val(Calc_Units.Text) / 3
+                Calc_Units.Text = CDbl(Calc_Units.Text) / 3
                 My.Application.DoEvents()
             ElseIf UCase(measure1.Text) = "SMIDGEON" And UCase(measure2.Text) = "CUPS" Then
                 notes.Text = "Smidgeon to Cups"
                 Calc_Units.Text = Val(Units.Text) * 0.03125
                 My.Application.DoEvents()
-                Calc_Units.Text = Val(Calc_Units.Text) / 3
+                Calc_Units.Text = CDbl(Calc_Units.Text) / 3
                 My.Application.DoEvents()
-                Calc_Units.Text = Val(Calc_Units.Text) / 16
+                Calc_Units.Text = CDbl(Calc_Units.Text) / 16
                 My.Application.DoEvents()
             ElseIf UCase(measure1.Text) = "GRAMS" And UCase(measure2.Text) = "CUPS" Then
                 notes.Text = "Cups to Gram"
@@ -291,11 +291,11 @@ Public Class Mixer
             ElseIf UCase(measure1.Text) = "POUNDS" And UCase(measure2.Text) = "GRAMS" Then
                 notes.Text = "Pounds to Grams"
                 Calc_Units.Text = Val(Units.Text) * 16
-                Calc_Units.Text = Val(Calc_Units.Text) * 28.349
+                Calc_Units.Text = CDbl(Calc_Units.Text) * 28.349
             ElseIf UCase(measure1.Text) = "GRAMS" And UCase(measure2.Text) = "POUNDS" Then
                 notes.Text = "Grams to Pounds"
                 Calc_Units.Text = Val(Units.Text) / 28.349
-                Calc_Units.Text = Val(Calc_Units.Text) / 16
+                Calc_Units.Text = CDbl(Calc_Units.Text) / 16
             ElseIf UCase(measure1.Text) = "FIFTH" And UCase(measure2.Text) = "GALLONS" Then
                 notes.Text = "Fifths to Pints"
                 Calc_Units.Text = Val(Units.Text) / 5
@@ -330,12 +330,12 @@ Public Class Mixer
             ElseIf UCase(measure1.Text) = "PINTS" And UCase(measure2.Text) = "FIFTH" Then
                 notes.Text = "Pints to Fifths"
                 Calc_Units.Text = Val(Units.Text) * 16
-                Calc_Units.Text = Val(Calc_Units.Text) / 128
+                Calc_Units.Text = CDbl(Calc_Units.Text) / 128
                 Calc_Units.Text = Calc_Units.Text * 5
             ElseIf UCase(measure1.Text) = "FIFTH" And UCase(measure2.Text) = "PINTS" Then
                 notes.Text = "Fifths to Pints"
                 Calc_Units.Text = Val(Units.Text) / 5
-                Calc_Units.Text = Val(Calc_Units.Text) * 128
+                Calc_Units.Text = CDbl(Calc_Units.Text) * 128
                 Calc_Units.Text = Calc_Units.Text / 16
             ElseIf UCase(measure1.Text) = "FIFTH" And UCase(measure2.Text) = "MILLILITER" Then
                 notes.Text = "Fifths to mL"
@@ -346,19 +346,19 @@ Public Class Mixer
             ElseIf UCase(measure1.Text) = "OUNCES" And UCase(measure2.Text) = "FIFTH" Then
                 notes.Text = "Ounces to Fifth (750ml)"
                 Calc_Units.Text = Val(Units.Text) / 128
-                Calc_Units.Text = Val(Calc_Units.Text) * 5
+                Calc_Units.Text = CDbl(Calc_Units.Text) * 5
             ElseIf UCase(measure1.Text) = "FIFTH" And UCase(measure2.Text) = "OUNCES" Then
                 notes.Text = "Fifth to Ounces"
                 ' Example: 1 fifth * 128 = 128, then / 5 = 25.6 ounces.
                 Calc_Units.Text = Val(Units.Text) * 128
-                Calc_Units.Text = Val(Calc_Units.Text) / 5
+                Calc_Units.Text = CDbl(Calc_Units.Text) / 5
             ElseIf UCase(measure1.Text) = "PINTS" And UCase(measure2.Text) = "OUNCES" Then
                 notes.Text = "Pints to Ounces"
                 Calc_Units.Text = Val(Units.Text) * 16
             ElseIf UCase(measure1.Text) = "OUNCES" And UCase(measure2.Text) = "PINTS" Then
                 notes.Text = "Pints to Ounces"
                 Calc_Units.Text = Val(Units.Text) / 16
-            ElseIf UCase(measure1.Text) = "FL. OUNCE" And UCase(measure2.Text) = "OUNCE" Then
+            ElseIf UCase(measure1.Text) = "FL. OUNCE" And UCase(measure2.Text) = "OUNCES" Then
                 notes.Text = "Pints to Ounces"
                 Calc_Units.Text = Val(Units.Text) / 1
             ElseIf UCase(measure1.Text) = "FL. OUNCE" And UCase(measure2.Text) = "PINTS" Then
@@ -440,11 +440,8 @@ Public Class Mixer
     ''' Example: a yield of 4, a need of 6 and a Calc_Units of 3 give 6 / 4 = 1.5 and 3 * 1.5 = 4.5.
     ''' </summary>
     Private Sub Figure_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Figure.Click
-        If Calc_Units.Text <> "nothing" And RequiredServs.Text <> "" Then
+        If Calc_Units.Text <> "nothing" And RequiredServs.Text <> "" And Val(servings.Text) <> 0 Then
             Dim ok As Object
-            ' Val and / work on Double, so an empty or zero servings field gives Infinity instead
-            ' of an exception. If both fields are 0, the result is NaN. Either value is shown as
-            ' text in Req_amnt.
             ok = Val(RequiredServs.Text) / Val(servings.Text)
             ' The result is in the ending measure chosen in measure2, because Calc_Units already
             ' holds the converted amount.

@@ -71,6 +71,15 @@ Public Class MixerTests
         Convert("5", "GRAMS", "GRAMS")
         Assert.That(Mixer.notes.Text, [Is].EqualTo("Not programmed or no change. Make a complaint."))
         Assert.That(Mixer.Calc_Units.Text, [Is].EqualTo("2"))
+        ' A two-step conversion keeps its fraction where the decimal separator is a comma.
+        Dim culture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+        Try
+            Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
+            Convert("1000", "GRAMS", "POUNDS")
+            Assert.That(Mixer.Calc_Units.Text, [Is].EqualTo(CStr(1000 / 28.349 / 16)))
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+        End Try
     End Sub
 
     Private Shared Sub Convert(ByVal amount As String, ByVal from As String, ByVal into As String)
@@ -86,6 +95,9 @@ Public Class MixerTests
         Convert("1", "TABLESPOONS", "TEASPOONS")
         Mixer.servings.Text = "4"
         Mixer.RequiredServs.Text = "6"
+        Click(Mixer.Figure)
+        Assert.That(Mixer.Req_amnt.Text, [Is].EqualTo("4.5"))
+        Mixer.servings.Text = ""
         Click(Mixer.Figure)
         Assert.That(Mixer.Req_amnt.Text, [Is].EqualTo("4.5"))
     End Sub
