@@ -220,7 +220,7 @@ Err_Control:
 
 
         mailclient.EnableSsl = True
-        mailclient.Credentials = New System.Net.NetworkCredential("emailer@mailservice.example", "YOUR_SMTP_PASSWORD")
+        mailclient.Credentials = New System.Net.NetworkCredential("emailer@mailservice.example", System.Configuration.ConfigurationManager.AppSettings("MailservicePassword"))
         ' The string is converted to Integer implicitly, which compiles only with Option Strict
         ' Off.
         mailclient.Port = "5125"

@@ -554,7 +554,7 @@ label1:
         ' With EnableSsl, SmtpClient connects in plain text and then upgrades with STARTTLS. A
         ' server that expects TLS from the first byte makes Send fail and jumps to oops.
         SmtpMail.EnableSsl = True
-        SmtpMail.Credentials = New System.Net.NetworkCredential("emailer@brightkitchen.example", "SMTP_PASSWORD")
+        SmtpMail.Credentials = New System.Net.NetworkCredential("emailer@brightkitchen.example", System.Configuration.ConfigurationManager.AppSettings("BrightkitchenPassword"))
         ' Port is an Integer, so this string is converted implicitly. Text that is not numeric
         ' raises a cast error, which is handled at oops.
         SmtpMail.Port = "5125"
