@@ -38,15 +38,13 @@ Load_Err:
     ''' <summary>
     ''' With Shop_Make checked, a Recipe_View of its own fills Shopping_List while it loads and
     ''' then closes itself, so an open Recipe Viewer stays as it is. An open Shopping_List is closed
-    ''' first so that a fresh one is filled. Recipe_View shows Shopping_List only when a side recipe
-    ''' exists, so it is shown here too.
+    ''' first so that a fresh one is filled.
     ''' </summary>
     Private Sub Shopping_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Shopping.Click
         Dim list_maker As New Recipe_View
         If Shopping_List.Visible Then Shopping_List.Close()
         list_maker.Shop_Make.Checked = True
         list_maker.Show()
-        Shopping_List.Show()
     End Sub
 
     Private Sub Equiv_Chart_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Equiv_Chart.Click

@@ -594,9 +594,6 @@ Public Class Recipe_View
                         Side_List.Items.Add(stinky)
                         If Shop_Make.Checked = True Then
                             Shopping_List.Recipe_List.Items.Add(stinky)
-                            ' Shopping_List is shown only from the Side section, once per side
-                            ' recipe added. With no side recipes, this handler never shows it.
-                            Shopping_List.Show()
                         End If
                     Else
                         'End If part of overall code
@@ -612,10 +609,11 @@ Public Class Recipe_View
             End Using
             '-------------------------------------------------------------------------------------------
         End If 'This is end off "B_Rdme" combined recipe fileread module
-        ' With Shop_Make or FoodCoster checked, the form closes itself once the lists are read.
-        ' Both boxes are hidden, so they can only be checked from code. The count lines below
-        ' still run.
+        ' With Shop_Make or FoodCoster checked, the form closes itself once the lists are read;
+        ' with Shop_Make, after showing the filled Shopping_List. Both boxes are hidden, so they
+        ' can only be checked from code. The count lines below still run.
         If Shop_Make.Checked = True Then
+            Shopping_List.Show()
             Me.Close()
         Else
             If FoodCoster.Checked = True Then
@@ -672,9 +670,9 @@ Err_Section:
         Dim file As String
         Dim kay As Boolean
         Dim prende() As String
-        ' There are 101 slots. A longer record runs past the end, and this handler has no On Error
-        ' trap.
-        ReDim prende(100)
+        ' There are 1001 slots, as in the load handler's buffer. A longer record runs past the end,
+        ' and this handler has no On Error trap.
+        ReDim prende(1000)
         Dim kate As String
         kate = ""
         Dim line As String
@@ -756,6 +754,7 @@ Err_Section:
                     prende(c) = ""
                 Next c
                 fowl = 0
+                ReDim picn(2)
             Loop Until file Is Nothing Or kay = True
             appet.Close()
         End Using
@@ -803,7 +802,7 @@ Err_Section:
         Dim file As String
         Dim kay As Boolean
         Dim prende() As String
-        ReDim prende(100)
+        ReDim prende(1000)
         Dim kate As String
         kate = ""
         Dim line As String
@@ -868,6 +867,7 @@ Err_Section:
                     prende(c) = ""
                 Next c
                 fowl = 0
+                ReDim picn(2)
             Loop Until file Is Nothing Or kay = True
             appet.Close()
         End Using
@@ -883,7 +883,7 @@ Err_Section:
         Dim file As String
         Dim kay As Boolean
         Dim prende() As String
-        ReDim prende(100)
+        ReDim prende(1000)
         Dim kate As String
         kate = ""
         Dim line As String
@@ -948,6 +948,7 @@ Err_Section:
                     prende(c) = ""
                 Next c
                 fowl = 0
+                ReDim picn(2)
             Loop Until file Is Nothing Or kay = True
             appet.Close()
         End Using
@@ -963,7 +964,7 @@ Err_Section:
         Dim file As String
         Dim kay As Boolean
         Dim prende() As String
-        ReDim prende(100)
+        ReDim prende(1000)
         Dim kate As String
         kate = ""
         Dim line As String
@@ -1028,6 +1029,7 @@ Err_Section:
                     prende(c) = ""
                 Next c
                 fowl = 0
+                ReDim picn(2)
             Loop Until file Is Nothing Or kay = True
             appet.Close()
         End Using
@@ -1043,7 +1045,7 @@ Err_Section:
         Dim file As String
         Dim kay As Boolean
         Dim prende() As String
-        ReDim prende(100)
+        ReDim prende(1000)
         Dim kate As String
         kate = ""
         Dim line As String
@@ -1108,6 +1110,7 @@ Err_Section:
                     prende(c) = ""
                 Next c
                 fowl = 0
+                ReDim picn(2)
             Loop Until file Is Nothing Or kay = True
             appet.Close()
         End Using
@@ -1123,7 +1126,7 @@ Err_Section:
         Dim file As String
         Dim kay As Boolean
         Dim prende() As String
-        ReDim prende(100)
+        ReDim prende(1000)
         Dim kate As String
         kate = ""
         Dim line As String
@@ -1188,6 +1191,7 @@ Err_Section:
                     prende(c) = ""
                 Next c
                 fowl = 0
+                ReDim picn(2)
             Loop Until file Is Nothing Or kay = True
             appet.Close()
         End Using
@@ -1203,7 +1207,7 @@ Err_Section:
         Dim file As String
         Dim kay As Boolean
         Dim prende() As String
-        ReDim prende(100)
+        ReDim prende(1000)
         Dim kate As String
         kate = ""
         Dim line As String
@@ -1268,6 +1272,7 @@ Err_Section:
                     prende(c) = ""
                 Next c
                 fowl = 0
+                ReDim picn(2)
             Loop Until file Is Nothing Or kay = True
             appet.Close()
         End Using
@@ -1321,7 +1326,7 @@ Err_trap:
         Dim file As String
         Dim kay As Boolean
         Dim prende() As String
-        ReDim prende(100)
+        ReDim prende(1000)
         Dim kate As String
         kate = ""
         Dim line As String
@@ -1386,6 +1391,7 @@ Err_trap:
                     prende(c) = ""
                 Next c
                 fowl = 0
+                ReDim picn(2)
             Loop Until file Is Nothing Or kay = True
             appet.Close()
         End Using
@@ -1399,7 +1405,7 @@ Err_trap:
         Dim file As String
         Dim kay As Boolean
         Dim prende() As String
-        ReDim prende(100)
+        ReDim prende(1000)
         Dim kate As String
         kate = ""
         Dim line As String
@@ -1464,6 +1470,7 @@ Err_trap:
                     prende(c) = ""
                 Next c
                 fowl = 0
+                ReDim picn(2)
             Loop Until file Is Nothing Or kay = True
             appet.Close()
         End Using
@@ -1569,7 +1576,7 @@ local_err:
         ' temp(11) to temp(14), leaves dsm(1) at 16, and makes x 16 - 12 = 4.
         x = dsm(1) - dsm(0)
         reader = dsm(2) - dsm(1)
-        For grow = 0 To x Step 1
+        For grow = 0 To x - 1 Step 1
             c_tr = "Splitting " & erector(grow) & " by spaces."
             ' Each ingredient line is sent on its own, and "INGRED" selects the ingredient split
             ' in SplitNSend.
@@ -1582,6 +1589,7 @@ local_err:
 local_err:
         Dim errNum As Integer
         errNum = Err.Number
+        If spf IsNot Nothing Then spf.Close()
         ' c_tr names the last stage reached, which narrows down where the error came from.
         MsgBox("An error occurred in the Import 2 converter Function. Error # " + CStr(Err.Number) + ". This means " + Err.Description + ". The Error Tracker states " + c_tr + ". Array Indices are (d=" + CStr(grow) + "; b=" + CStr(x))
         Exit Function
@@ -1623,11 +1631,11 @@ local_err:
         Converter.dishtitle_text.Text = Entry_Name.Text
         Converter.Show()
         Exit Function
-' Errors end here with no message. The number is kept only in E and that line adds nothing, so the
-' import goes on with the next line.
+' Errors end here with a message naming the line, and the import goes on with the next line.
 local_err:
         Dim E As Integer
         E = Err.Number
+        MsgBox("An error occurred in the Split N Send Function. Error # " + CStr(E) + ". This means " + Err.Description + ". The line ''" + ObjectString + "'' was not added to the converter.")
         Exit Function
     End Function
 
@@ -1659,7 +1667,7 @@ local_err:
         Dim file As String
         Dim kay As Boolean
         Dim prende() As String
-        ReDim prende(100)
+        ReDim prende(1000)
         Dim kate As String
         kate = ""
         Dim line As String
@@ -1726,6 +1734,7 @@ local_err:
                     prende(c) = ""
                 Next c
                 fowl = 0
+                ReDim picn(2)
             Loop Until file Is Nothing Or kay = True
             appet.Close()
         End Using
@@ -1763,10 +1772,12 @@ local_err:
             ' Keeps the last line read, and its number, in Err_Track.
             Err_Track = "Tracked information : Line # " + CStr(num) + "; String Value : " + checks
         Loop Until checks Is Nothing
+        record.Close()
         Dim choiced, which_line As String
         Do
-            ' 7 is MsgBoxResult.No. It is checked only after the requested line has been shown.
+            ' 7 is MsgBoxResult.No, which ends the inspection before a line is asked for.
             choiced = MsgBox("Would you like to inspect a specific line?", MsgBoxStyle.YesNo, "Inspect Array")
+            If choiced = 7 Then Exit Do
             which_line = InputBox("Please enter the line you would like to see.", "Line specification")
             ' A non-numeric or out-of-range entry makes the lookup fail and jumps to local_err,
             ' which ends the inspection. A number past the end of the file shows an empty value.
@@ -1776,6 +1787,7 @@ local_err:
 local_err:
         Dim errn As Integer
         errn = Err.Number
+        record.Close()
         MsgBox("An error # " + CStr(Err.Number) + " has occurred. This means " + Err.Description)
         Exit Sub
     End Sub

@@ -14,7 +14,7 @@ Public Class RecipeViewTests
         Open(Recipe_View)
         Recipe_View.Close()
         WriteCategory("APPETIZER.txt", Record("Zesty Dip", "Double-click to set picture 1", "2 cups sour cream", "1 tbsp dried chives"),
-                      Record("Bean Salsa", "Double-click to set picture 1", "1 can black beans"))
+                      Record("Bean Salsa", "Double-click to set picture 1", "1 can black beans", "2 limes"))
         WriteCategory("CROCK POT.txt", Record("Pot Roast", Picture, "3 lbs beef chuck"))
         Using image As New Bitmap(4, 4)
             image.Save(Picture, Imaging.ImageFormat.Png)
@@ -73,6 +73,18 @@ Public Class RecipeViewTests
         Assert.That(Recipe_View.Entry_Name.Text, [Is].EqualTo("Recipe: Pot Roast"))
         Assert.That(Recipe_View.PictureBox1.ImageLocation, [Is].EqualTo(Picture))
         Assert.That(Recipe_View.PictureBox2.ImageLocation, [Is].Null)
+        ' A record with no picture block shows no earlier record's picture, and a record longer
+        ' than a hundred lines shows whole.
+        Dim toast As String() = Record("Plain Toast", "", "2 slices white bread").Where(Function(l) l <> "" AndAlso l <> "ATTACHED PICTURE:" AndAlso l <> "Double-click to set picture 2").ToArray()
+        Dim stew As String() = Record("Big Stew", "", Enumerable.Range(1, 120).Select(Function(i) i & " cups beef stock").ToArray())
+        WriteCategory("CROCK POT.txt", Record("Pot Roast", Picture, "3 lbs beef chuck"), toast, stew)
+        Recipe_View.Close()
+        Open(Recipe_View)
+        Show(Recipe_View.CrockList, "Plain Toast")
+        Assert.That(Recipe_View.Recipe.Text, Does.StartWith("Recipe: Plain Toast"))
+        Assert.That(Recipe_View.PictureBox1.ImageLocation, [Is].Null)
+        Show(Recipe_View.CrockList, "Big Stew")
+        Assert.That(Recipe_View.Recipe.Text, Does.Contain("120 cups beef stock").And.Contain("This recipe was saved"))
     End Sub
 
     <Test>
@@ -88,6 +100,13 @@ Public Class RecipeViewTests
         Assert.That(Items(Converter.Amount), [Is].EqualTo({"2", "1"}))
         Assert.That(Items(Converter.Measurement), [Is].EqualTo({"cups", "tbsp"}))
         Assert.That(Converter.dishtitle_text.Text, [Is].EqualTo("Recipe: Zesty Dip"))
+        ' A line of fewer than four words is not taken, and the import says so.
+        Show(Recipe_View.App_List, "Bean Salsa")
+        Answer("OK", "OK")
+        Click(Recipe_View.Import_Recipe)
+        Assert.That(Seen.Count, [Is].EqualTo(2))
+        Assert.That(Seen(0), Does.Contain("2 limes"))
+        Assert.That(Items(Converter.Item), [Is].EqualTo({"sour cream", "dried chives", "black beans"}))
     End Sub
 
     <Test>
@@ -128,9 +147,10 @@ Public Class RecipeViewTests
     <Test>
     Public Sub File_analysis_shows_the_line_asked_for()
         OpenWithRecipes()
-        Answer("No", "3", "OK")
+        Answer("Yes", "3", "OK", "No")
         Click(Recipe_View.File_Analysis)
-        Assert.That(LastSeen(), Does.EndWith(": Array Entry # 3 reads as ''Recipe: Zesty Dip'' ...looping..."))
+        Assert.That(Seen.Count, [Is].EqualTo(4))
+        Assert.That(Seen(2), Does.EndWith(": Array Entry # 3 reads as ''Recipe: Zesty Dip'' ...looping..."))
     End Sub
 
     <Test>
