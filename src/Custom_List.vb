@@ -6,8 +6,8 @@ Public Class Custom_List
     Private Sub Add_Item_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Add_Item.Click
         Dim additem As String
         additem = InputBox("Please enter the description of the item to add to your shopping list", "Item entry")
-        ' InputBox returns an empty string on Cancel, and that is added as an entry too.
-        ItemList.Items.Add(additem)
+        ' InputBox returns an empty string on Cancel, and that adds nothing.
+        If additem <> "" Then ItemList.Items.Add(additem)
     End Sub
 
     Private Sub ItemList_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles ItemList.DoubleClick
@@ -24,8 +24,8 @@ Public Class Custom_List
 
         If got_ingredient = MsgBoxResult.Yes Then
             ingredient_editor = InputBox("Please make your changes to the following entry and then click ''OK'' to save them.", "Edit Ingredient Entry...", ItemList.Text)
-            ' An empty string from Cancel replaces the entry as well.
-            ItemList.Items.Item(selected_ingredient) = ingredient_editor
+            ' An empty string from Cancel keeps the entry as it was.
+            If ingredient_editor <> "" Then ItemList.Items.Item(selected_ingredient) = ingredient_editor
             Exit Sub
         ElseIf got_ingredient = MsgBoxResult.No Then
             MsgBox("Please double-click the correct entry to edit.", , "Wrong entry selected...")

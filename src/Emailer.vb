@@ -233,9 +233,9 @@ Err_Control:
 Err_Control:
         Dim err_value As Integer
         err_value = Err.Number
-        ' Error 5 gets a message about the contact format. Every other error is reported as a
-        ' connection problem.
-        If err_value = 5 Then
+        ' Errors 5 and 9 (a contact without ";") get a message about the contact format. Every
+        ' other error is reported as a connection problem.
+        If err_value = 5 Or err_value = 9 Then
             MsgBox("An error occurred while sending your the information to your email. The error code is : " & Err.Number & "; This means : " & Err.Description & ". This usually occurs while the application is splitting up the contact name and contact email. If you just typed an email address in, please use the ''Email List Manager'' on the ''Shopping List Manager'' form to create your contacts.", vbInformation, "Error " & Err.Number & "Occurred")
         Else
             MsgBox("An error occurred while sending your the information to your email. The error code is : " & Err.Number & "; This means : " & Err.Description & ". Check your internet connection and try again.", vbInformation, "Error " & Err.Number & "Occurred")

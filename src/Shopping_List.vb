@@ -26,8 +26,8 @@ Public Class Shopping_List
         Dim b As Integer 'Counter for the recipe list loop and the file loop
         Dim line_count As Long = 0 'Total line count of the file (for error reporting only)
         Dim ReadLine_Bool As Boolean 'Boolean to determine when to stop reading in the recipe
-        Dim Item_List(50) As Object 'What file each dish needs to be read in from
-        Dim Dish_List(50) As String 'What dishes need to be read in from each file
+        Dim Item_List(500) As Object 'What file each dish needs to be read in from
+        Dim Dish_List(500) As String 'What dishes need to be read in from each file
         Dim Recipe_Name As Object 'Holds the clean recipe from the file
         Dim Total_Count As Integer = 0 'How many total dishes need to be read in
         Dim All_Lines As String, p As Integer 'Prepares the ingredientlist and keeps track of what line is currently being input
@@ -265,7 +265,7 @@ Next_checked_item:
             Dim Recipes_file As String = My.Application.Info.DirectoryPath & "\Recipes\" & Item_List(b) & ".txt" 'The category file that holds the recipe
             tr_obj = New System.IO.StreamReader(Recipes_file)
             ReadLine_Bool = False
-            Dim All_DishNames(0 To 100) As Object
+            Dim All_DishNames(0 To 1000) As Object
             Dim m2 As Integer = 0
 
             Do 'Read the files on the scanned list in the next 2 lines
@@ -276,7 +276,7 @@ Next_checked_item:
                 Recipe_Name = Microsoft.VisualBasic.Right(Nxt_cut, Nxt_cut.Length - 8) 'Strips out the recipes number and tab
                 If Recipe_Name = Dish_List(b) Then 'Does the recipe that was read in, match one of the checked dishes
                     ' A recipe block runs up to and including the first line that starts with
-                    ' "This recipe". All_DishNames holds 101 lines, 0 to 100.
+                    ' "This recipe". All_DishNames holds 1001 lines, 0 to 1000.
                     Do
                         line_count = line_count + 1 'Keep track of what line it's on in case an error occurs
                         All_DishNames(m2) = tr_obj.ReadLine
@@ -290,9 +290,10 @@ Next_checked_item:
 
                 End If
                 ' If no title in the file matches the dish, reading runs to the end of the file,
-                ' and error 91 then ends the scan with no message, skipping any dishes still left.
+                ' and error 91 then ends the scan with a message, skipping any dishes still left.
                 line_count = line_count + 1 'Keep track of what line it's on in case an error occurs
             Loop Until ReadLine_Bool = True
+            tr_obj.Close()
 
             '------------This next portion of code works to pull the ingredients list from the dish_name file
             Dim c2 As Integer
@@ -305,8 +306,8 @@ Next_checked_item:
             Ingred_String = ""
             Ingred_list.Items.Add("Ingredient List for : " & Recipe_Name)
             ' Ingredients are the lines after the INGREDIENTS marker up to the line just before
-            ' DIRECTIONS. When a marker is not found, Ing_Index and Dir_Line keep the values from
-            ' the previous dish.
+            ' DIRECTIONS. When a marker is not found, Ing_Index and Dir_Line keep the 0 they are
+            ' reset to for each dish.
             For c2 = Ing_Index + 1 To Dir_Line
                 Ingred_list.Items.Add(All_DishNames(c2))
             Next
@@ -316,20 +317,24 @@ Next_checked_item:
             line_count = 0 'Prepare for the next file to be read in
             ReadLine_Bool = False
             m2 = 0
+            Ing_Index = 0
+            Dir_Line = 0
         Next
 
         Exit Sub
 
 DS_error:
         Dim errNum As Integer : errNum = Err.Number
-        ' Error 5 is a line too short to strip. Error 91 ends the scan with no message. Any other
-        ' error also ends it with no message.
+        ' Error 5 is a line too short to strip. Error 91, a dish not found in its file, and any
+        ' other error end the scan with their number and description.
+        If tr_obj IsNot Nothing Then tr_obj.Close()
         Select Case errNum
             Case 5
                 MsgBox("An error # " & Err.Number & " has occurred. This means " & Err.Description & " This occurred reading part of a file. The line # is " & line_count & ". The last successful read in was " & Recipe_Name & ". This only occurs during a read in routine where a blank line is encountered. Please go through your recipe file and delete the blank lines. " & _
                      "If this is the case, their is probably a really short line. The lines should be at least eight characters. Use ''----'' to fill a line to reach 8 characters.", , "Error Occurred")
 
-            Case 91 : Exit Sub
+            Case Else
+                MsgBox("An error # " & Err.Number & " has occurred. This means " & Err.Description, , "Error Occurred")
         End Select
 
     End Sub

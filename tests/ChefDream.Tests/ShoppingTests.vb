@@ -35,6 +35,11 @@ Public Class ShoppingTests
         Assert.That(IsOpen("Recipe_View") AndAlso Not Recipe_View.Shop_Make.Checked)
         Assert.That(Items(Shopping_List.Ingred_list).Where(Function(i) Not i.StartsWith("-----")),
                     [Is].EqualTo({"Ingredient List for : Zesty Dip", "2 cups sour cream", "1 tbsp dried chives", "Ingredient List for : Pot Roast", "3 lbs beef chuck"}))
+        ' A ticked header is no dish in its file: the scan says it stopped.
+        Shopping_List.Recipe_List.SetItemChecked(0, True)
+        Answer("OK")
+        Click(Shopping_List.Dish_Scan)
+        Assert.That(LastSeen(), Does.StartWith("Error Occurred: An error # 91 has occurred."))
     End Sub
 
     <Test>
@@ -71,6 +76,9 @@ Public Class ShoppingTests
         Click(Custom_List.Add_Item)
         Custom_List.ItemList.SelectedIndex = 1
         Answer("Yes", "oat milk")
+        Raise(Custom_List.ItemList, "DoubleClick")
+        Assert.That(Items(Custom_List.ItemList), [Is].EqualTo({"eggs", "oat milk"}))
+        Answer("Yes")
         Raise(Custom_List.ItemList, "DoubleClick")
         Assert.That(Items(Custom_List.ItemList), [Is].EqualTo({"eggs", "oat milk"}))
         Answer("OK", "OK")
