@@ -31,91 +31,91 @@ Public Class Recipe_View
         If (Not (My.Computer.FileSystem.FileExists(My.Application.Info.DirectoryPath + "\Recipes\APPETIZER.txt"))) Then
             ' A new file gets just the booklet title and a dashed line. The readers below and the
             ' double-click handlers skip exactly these two lines.
-            Using appettcr As New StreamWriter(My.Application.Info.DirectoryPath + "\Recipes\APPETIZER.txt")
-                appettcr.WriteLine("APPETIZERS RECIPE BOOKLET")
-                appettcr.WriteLine("----------------------------------------")
-                appettcr.Close() 'Close definitely has to go before the connections session is reopened. This is necesary. MANDATORY!!!.
+            Using writer As New StreamWriter(My.Application.Info.DirectoryPath + "\Recipes\APPETIZER.txt")
+                writer.WriteLine("APPETIZERS RECIPE BOOKLET")
+                writer.WriteLine("----------------------------------------")
+                writer.Close() 'Close definitely has to go before the connections session is reopened. This is necesary. MANDATORY!!!.
                 b_rdme = False
             End Using
         End If
         '--------------------------------------OTHER--------------------------------------------------------
         If (Not (My.Computer.FileSystem.FileExists(My.Application.Info.DirectoryPath + "\Recipes\OTHER.txt"))) Then
-            Using esposito As New StreamWriter(My.Application.Info.DirectoryPath + "\Recipes\OTHER.txt")
-                esposito.WriteLine("OTHER ITEMS RECIPE BOOKLET")
-                esposito.WriteLine("----------------------------------------")
-                esposito.Close() 'Close definitely has to go before the connections session is reopened. This is necesary. MANDATORY!!!.
+            Using writer As New StreamWriter(My.Application.Info.DirectoryPath + "\Recipes\OTHER.txt")
+                writer.WriteLine("OTHER ITEMS RECIPE BOOKLET")
+                writer.WriteLine("----------------------------------------")
+                writer.Close() 'Close definitely has to go before the connections session is reopened. This is necesary. MANDATORY!!!.
                 b_rdme = False
             End Using
         End If
         '--------------------------------------SIDE--------------------------------------------------------
         If (Not (My.Computer.FileSystem.FileExists(My.Application.Info.DirectoryPath + "\Recipes\SIDE.txt"))) Then
-            Using oahu As New StreamWriter(My.Application.Info.DirectoryPath + "\Recipes\SIDE.txt")
-                oahu.WriteLine("SIDES RECIPE BOOKLET")
-                oahu.WriteLine("----------------------------------------")
-                oahu.Close() 'Close definitely has to go before the connections session is reopened. This is necesary. MANDATORY!!!.
+            Using writer As New StreamWriter(My.Application.Info.DirectoryPath + "\Recipes\SIDE.txt")
+                writer.WriteLine("SIDES RECIPE BOOKLET")
+                writer.WriteLine("----------------------------------------")
+                writer.Close() 'Close definitely has to go before the connections session is reopened. This is necesary. MANDATORY!!!.
                 b_rdme = False
             End Using
         End If
         '--------------------------------------CROCK POT--------------------------------------------------------
         If (Not (My.Computer.FileSystem.FileExists(My.Application.Info.DirectoryPath + "\Recipes\CROCK POT.txt"))) Then
-            Using briar As New StreamWriter(My.Application.Info.DirectoryPath + "\Recipes\CROCK POT.txt")
-                briar.WriteLine("CROCK POT RECIPE BOOKLET")
-                briar.WriteLine("----------------------------------------")
-                briar.Close() 'Close definitely has to go before the connections session is reopened. This is necesary. MANDATORY!!!.
+            Using writer As New StreamWriter(My.Application.Info.DirectoryPath + "\Recipes\CROCK POT.txt")
+                writer.WriteLine("CROCK POT RECIPE BOOKLET")
+                writer.WriteLine("----------------------------------------")
+                writer.Close() 'Close definitely has to go before the connections session is reopened. This is necesary. MANDATORY!!!.
                 b_rdme = False
             End Using
         End If
         '--------------------------------------ENTREE--------------------------------------------------------
         If (Not (My.Computer.FileSystem.FileExists(My.Application.Info.DirectoryPath + "\Recipes\ENTREE.txt"))) Then
-            Using goblin As New StreamWriter(My.Application.Info.DirectoryPath + "\Recipes\ENTREE.txt")
-                goblin.WriteLine("ENTREES RECIPE BOOKLET")
-                goblin.WriteLine("----------------------------------------")
-                goblin.Close() 'Close definitely has to go before the connections session is reopened. This is necesary. MANDATORY!!!.
+            Using writer As New StreamWriter(My.Application.Info.DirectoryPath + "\Recipes\ENTREE.txt")
+                writer.WriteLine("ENTREES RECIPE BOOKLET")
+                writer.WriteLine("----------------------------------------")
+                writer.Close() 'Close definitely has to go before the connections session is reopened. This is necesary. MANDATORY!!!.
                 b_rdme = False
             End Using
         End If
         '--------------------------------------DESSERT-----------------------------------------------------------
         If (Not (My.Computer.FileSystem.FileExists(My.Application.Info.DirectoryPath + "\Recipes\DESSERT.txt"))) Then
-            Using snor As New StreamWriter(My.Application.Info.DirectoryPath + "\Recipes\DESSERT.txt")
-                snor.WriteLine("DESSERT RECIPE BOOKLET")
-                snor.WriteLine("----------------------------------------")
-                snor.Close() 'Close definitely has to go before the connections session is reopened. This is necesary. MANDATORY!!!.
+            Using writer As New StreamWriter(My.Application.Info.DirectoryPath + "\Recipes\DESSERT.txt")
+                writer.WriteLine("DESSERT RECIPE BOOKLET")
+                writer.WriteLine("----------------------------------------")
+                writer.Close() 'Close definitely has to go before the connections session is reopened. This is necesary. MANDATORY!!!.
                 b_rdme = False
             End Using
         End If
         '--------------------------------------DRINK-----------------------------------------------------------
         If (Not (My.Computer.FileSystem.FileExists(My.Application.Info.DirectoryPath + "\Recipes\DRINK.txt"))) Then
-            Using pez As New StreamWriter(My.Application.Info.DirectoryPath + "\Recipes\DRINK.txt")
-                pez.WriteLine("DRINKS RECIPE BOOKLET")
-                pez.WriteLine("----------------------------------------")
-                pez.Close() 'Close definitely has to go before the connections session is reopened. This is necesary. MANDATORY!!!.
+            Using writer As New StreamWriter(My.Application.Info.DirectoryPath + "\Recipes\DRINK.txt")
+                writer.WriteLine("DRINKS RECIPE BOOKLET")
+                writer.WriteLine("----------------------------------------")
+                writer.Close() 'Close definitely has to go before the connections session is reopened. This is necesary. MANDATORY!!!.
                 b_rdme = False
             End Using
         End If
         '--------------------------------------BREAK-FAST-----------------------------------------------------------
         If (Not (My.Computer.FileSystem.FileExists(My.Application.Info.DirectoryPath + "\Recipes\BREAKFAST.txt"))) Then
-            Using eggs As New StreamWriter(My.Application.Info.DirectoryPath + "\Recipes\BREAKFAST.txt")
-                eggs.WriteLine("BREAKFAST RECIPE BOOKLET")
-                eggs.WriteLine("----------------------------------------")
-                eggs.Close() 'Close definitely has to go before the connections session is reopened. This is necesary. MANDATORY!!!.
+            Using writer As New StreamWriter(My.Application.Info.DirectoryPath + "\Recipes\BREAKFAST.txt")
+                writer.WriteLine("BREAKFAST RECIPE BOOKLET")
+                writer.WriteLine("----------------------------------------")
+                writer.Close() 'Close definitely has to go before the connections session is reopened. This is necesary. MANDATORY!!!.
                 b_rdme = False
             End Using
         End If
         '--------------------------------------SANDWICH-----------------------------------------------------------
         If (Not (My.Computer.FileSystem.FileExists(My.Application.Info.DirectoryPath + "\Recipes\SANDWICH.txt"))) Then
-            Using incost As New StreamWriter(My.Application.Info.DirectoryPath + "\Recipes\SANDWICH.txt")
-                incost.WriteLine("SANDWICH RECIPE BOOKLET")
-                incost.WriteLine("----------------------------------------")
-                incost.Close() 'Close definitely has to go before the connections session is reopened. This is necesary. MANDATORY!!!.
+            Using writer As New StreamWriter(My.Application.Info.DirectoryPath + "\Recipes\SANDWICH.txt")
+                writer.WriteLine("SANDWICH RECIPE BOOKLET")
+                writer.WriteLine("----------------------------------------")
+                writer.Close() 'Close definitely has to go before the connections session is reopened. This is necesary. MANDATORY!!!.
                 b_rdme = False
             End Using
         End If
         '--------------------------------------SAUCE-----------------------------------------------------------
         If (Not (My.Computer.FileSystem.FileExists(My.Application.Info.DirectoryPath + "\Recipes\SAUCE.txt"))) Then
-            Using hotsauce As New StreamWriter(My.Application.Info.DirectoryPath + "\Recipes\SAUCE.txt")
-                hotsauce.WriteLine("SAUCE RECIPE BOOKLET")
-                hotsauce.WriteLine("----------------------------------------")
-                hotsauce.Close() 'Close definitely has to go before the connections session is reopened. This is necesary. MANDATORY!!!.
+            Using writer As New StreamWriter(My.Application.Info.DirectoryPath + "\Recipes\SAUCE.txt")
+                writer.WriteLine("SAUCE RECIPE BOOKLET")
+                writer.WriteLine("----------------------------------------")
+                writer.Close() 'Close definitely has to go before the connections session is reopened. This is necesary. MANDATORY!!!.
                 b_rdme = False
             End Using
         End If
@@ -124,7 +124,7 @@ Public Class Recipe_View
             Dim cnt As Integer
             ' One buffer is shared by all ten category reads. A record longer than 1001 lines runs
             ' past the end, and the error lands in Err_Section.
-            Dim price(1000) As String
+            Dim record_lines(1000) As String
             cnt = 0
             '--------------------------------------APPETIZER-----------------------------------------------------------
             Using appet As New StreamReader(My.Application.Info.DirectoryPath + "\Recipes\APPETIZER.txt")
@@ -137,38 +137,38 @@ Public Class Recipe_View
                     ' other, sauce, side.
                     Shopping_List.Recipe_List.Items.Add("-------APPETIZERS-------")
                 End If
-                Dim book As String
-                Dim vo As Integer
+                Dim file_line As String
+                Dim slot As Integer
                 Dim name As String
-                Dim l As Integer
+                Dim name_length As Integer
                 ' Skips the two header lines written when the file was created.
-                book = appet.ReadLine
-                book = appet.ReadLine
+                file_line = appet.ReadLine
+                file_line = appet.ReadLine
                 Do
                     ' Reads one record. Every line up to and including the one starting "This rec"
-                    ' goes into price, and at end of file the Nothing that was read is stored too.
-                    ' Afterwards only price(0), the record's first line, is used.
+                    ' goes into record_lines, and at end of file the Nothing that was read is stored
+                    ' too. Afterwards only record_lines(0), the record's first line, is used.
                     Do
-                        book = appet.ReadLine
-                        price(cnt) = book
+                        file_line = appet.ReadLine
+                        record_lines(cnt) = file_line
                         cnt = cnt + 1
-                        name = Microsoft.VisualBasic.Left(book, 8)
-                    Loop Until name = "This rec" Or book Is Nothing
+                        name = Microsoft.VisualBasic.Left(file_line, 8)
+                    Loop Until name = "This rec" Or file_line Is Nothing
                     'Array for scanning-----------------------------------
-                    book = appet.ReadLine
+                    file_line = appet.ReadLine
                     ' The line after the "This rec" marker was just read and dropped; normally it
                     ' is the dashed line that closes the record, as in the block PicNFO describes.
                     ' A blank or missing first line means no record, so nothing is listed.
                     ' Non-blank lines left after the last marker count as one more record and get
                     ' listed.
-                    If price(0) <> "" Then
-                        name = price(0)
-                        l = name.Length
+                    If record_lines(0) <> "" Then
+                        name = record_lines(0)
+                        name_length = name.Length
                         ' The first eight characters of the record's first line are dropped to get
                         ' the list name, so a 20-character line gives a 12-character name. A first
                         ' line shorter than eight characters makes the length negative, Right
                         ' raises an error and the load jumps to Err_Section.
-                        name = Microsoft.VisualBasic.Right(name, l - 8)
+                        name = Microsoft.VisualBasic.Right(name, name_length - 8)
                         ' App_List is sorted, so names appear alphabetically rather than in file
                         ' order.
                         App_List.Items.Add(name)
@@ -179,14 +179,14 @@ Public Class Recipe_View
                         'End If part of overall code
                     End If
                     ' Clearing the first 100 slots is enough, because cnt restarts at 0 and only
-                    ' price(0) is ever read.
-                    vo = 0
+                    ' record_lines(0) is ever read.
+                    slot = 0
                     Do
-                        price(vo) = ""
-                        vo = vo + 1
-                    Loop Until (vo > 99)
+                        record_lines(slot) = ""
+                        slot = slot + 1
+                    Loop Until (slot > 99)
                     cnt = 0
-                Loop While book IsNot Nothing
+                Loop While file_line IsNot Nothing
                 appet.Close()
             End Using
             '-------------------------------------------------------------------------------------------
@@ -201,39 +201,39 @@ Public Class Recipe_View
                     Shopping_List.Recipe_List.Items.Add("-------DESSERTS-------")
                 End If
                 ' Same record walk as the appetizer block, with names going into Dess_List.
-                Dim dsrt As String
-                Dim vo23 As Integer
-                Dim names As String
-                Dim lpu As Integer
-                dsrt = dessert.ReadLine
-                dsrt = dessert.ReadLine
+                Dim file_line As String
+                Dim slot As Integer
+                Dim name As String
+                Dim name_length As Integer
+                file_line = dessert.ReadLine
+                file_line = dessert.ReadLine
                 Do
                     Do
-                        dsrt = dessert.ReadLine
-                        price(cnt) = dsrt
+                        file_line = dessert.ReadLine
+                        record_lines(cnt) = file_line
                         cnt = cnt + 1
-                        names = Microsoft.VisualBasic.Left(dsrt, 8)
-                    Loop Until names = "This rec" Or dsrt Is Nothing
+                        name = Microsoft.VisualBasic.Left(file_line, 8)
+                    Loop Until name = "This rec" Or file_line Is Nothing
                     'Array for scanning-----------------------------------
-                    dsrt = dessert.ReadLine
-                    If price(0) <> "" Then
-                        names = price(0)
-                        lpu = names.Length
-                        names = Microsoft.VisualBasic.Right(names, lpu - 8)
-                        Dess_List.Items.Add(names)
+                    file_line = dessert.ReadLine
+                    If record_lines(0) <> "" Then
+                        name = record_lines(0)
+                        name_length = name.Length
+                        name = Microsoft.VisualBasic.Right(name, name_length - 8)
+                        Dess_List.Items.Add(name)
                         If Shop_Make.Checked = True Then
-                            Shopping_List.Recipe_List.Items.Add(names)
+                            Shopping_List.Recipe_List.Items.Add(name)
                         End If
                     Else
                         'End If part of overall code
                     End If
-                    vo23 = 0
+                    slot = 0
                     Do
-                        price(vo23) = ""
-                        vo23 = vo23 + 1
-                    Loop Until (vo23 > 99)
+                        record_lines(slot) = ""
+                        slot = slot + 1
+                    Loop Until (slot > 99)
                     cnt = 0
-                Loop While dsrt IsNot Nothing
+                Loop While file_line IsNot Nothing
                 dessert.Close()
             End Using
             '-------------------------------------------------------------------------------------------
@@ -248,39 +248,39 @@ Public Class Recipe_View
                 If Shop_Make.Checked = True Then
                     Shopping_List.Recipe_List.Items.Add("-------CROCK POT-------")
                 End If
-                Dim slow As String
-                Dim vo45 As Integer
-                Dim roast As String
-                Dim lorikeet As Integer
-                slow = crock.ReadLine
-                slow = crock.ReadLine
+                Dim file_line As String
+                Dim slot As Integer
+                Dim name As String
+                Dim name_length As Integer
+                file_line = crock.ReadLine
+                file_line = crock.ReadLine
                 Do
                     Do
-                        slow = crock.ReadLine
-                        price(cnt) = slow
+                        file_line = crock.ReadLine
+                        record_lines(cnt) = file_line
                         cnt = cnt + 1
-                        roast = Microsoft.VisualBasic.Left(slow, 8)
-                    Loop Until roast = "This rec" Or slow Is Nothing
+                        name = Microsoft.VisualBasic.Left(file_line, 8)
+                    Loop Until name = "This rec" Or file_line Is Nothing
                     'Array for scanning-----------------------------------
-                    slow = crock.ReadLine
-                    If price(0) <> "" Then
-                        roast = price(0)
-                        lorikeet = roast.Length
-                        roast = Microsoft.VisualBasic.Right(roast, lorikeet - 8)
-                        CrockList.Items.Add(roast)
+                    file_line = crock.ReadLine
+                    If record_lines(0) <> "" Then
+                        name = record_lines(0)
+                        name_length = name.Length
+                        name = Microsoft.VisualBasic.Right(name, name_length - 8)
+                        CrockList.Items.Add(name)
                         If Shop_Make.Checked = True Then
-                            Shopping_List.Recipe_List.Items.Add(roast)
+                            Shopping_List.Recipe_List.Items.Add(name)
                         End If
                     Else
                         'End If part of overall code
                     End If
-                    vo45 = 0
+                    slot = 0
                     Do
-                        price(vo45) = ""
-                        vo45 = vo45 + 1
-                    Loop Until (vo45 > 99)
+                        record_lines(slot) = ""
+                        slot = slot + 1
+                    Loop Until (slot > 99)
                     cnt = 0
-                Loop While slow IsNot Nothing
+                Loop While file_line IsNot Nothing
                 crock.Close()
             End Using
             '---========================================================================================================
@@ -295,39 +295,39 @@ Public Class Recipe_View
                 If Shop_Make.Checked = True Then
                     Shopping_List.Recipe_List.Items.Add("-------DRINK-------")
                 End If
-                Dim wat As String
-                Dim vo02 As Integer
-                Dim smr As String
-                Dim lot As Integer
-                wat = drink.ReadLine
-                wat = drink.ReadLine
+                Dim file_line As String
+                Dim slot As Integer
+                Dim name As String
+                Dim name_length As Integer
+                file_line = drink.ReadLine
+                file_line = drink.ReadLine
                 Do
                     Do
-                        wat = drink.ReadLine
-                        price(cnt) = wat
+                        file_line = drink.ReadLine
+                        record_lines(cnt) = file_line
                         cnt = cnt + 1
-                        smr = Microsoft.VisualBasic.Left(wat, 8)
-                    Loop Until smr = "This rec" Or wat Is Nothing
+                        name = Microsoft.VisualBasic.Left(file_line, 8)
+                    Loop Until name = "This rec" Or file_line Is Nothing
                     'Array for scanning-----------------------------------
-                    wat = drink.ReadLine
-                    If price(0) <> "" Then
-                        smr = price(0)
-                        lot = smr.Length
-                        smr = Microsoft.VisualBasic.Right(smr, lot - 8)
-                        Drink_List.Items.Add(smr)
+                    file_line = drink.ReadLine
+                    If record_lines(0) <> "" Then
+                        name = record_lines(0)
+                        name_length = name.Length
+                        name = Microsoft.VisualBasic.Right(name, name_length - 8)
+                        Drink_List.Items.Add(name)
                         If Shop_Make.Checked = True Then
-                            Shopping_List.Recipe_List.Items.Add(smr)
+                            Shopping_List.Recipe_List.Items.Add(name)
                         End If
                     Else
                         'End If part of overall code
                     End If
-                    vo02 = 0
+                    slot = 0
                     Do
-                        price(vo02) = ""
-                        vo02 = vo02 + 1
-                    Loop Until (vo02 > 99)
+                        record_lines(slot) = ""
+                        slot = slot + 1
+                    Loop Until (slot > 99)
                     cnt = 0
-                Loop While wat IsNot Nothing
+                Loop While file_line IsNot Nothing
                 drink.Close()
             End Using
             '---------------------------------------------------------------------------------------------------------
@@ -341,39 +341,39 @@ Public Class Recipe_View
                 If Shop_Make.Checked = True Then
                     Shopping_List.Recipe_List.Items.Add("-------ENTREE-------")
                 End If
-                Dim ent_s As String
-                Dim vo12 As Integer
-                Dim ent_n As String
-                Dim kay As Integer
-                ent_s = ent.ReadLine
-                ent_s = ent.ReadLine
+                Dim file_line As String
+                Dim slot As Integer
+                Dim name As String
+                Dim name_length As Integer
+                file_line = ent.ReadLine
+                file_line = ent.ReadLine
                 Do
                     Do
-                        ent_s = ent.ReadLine
-                        price(cnt) = ent_s
+                        file_line = ent.ReadLine
+                        record_lines(cnt) = file_line
                         cnt = cnt + 1
-                        ent_n = Microsoft.VisualBasic.Left(ent_s, 8)
-                    Loop Until ent_n = "This rec" Or ent_s Is Nothing
+                        name = Microsoft.VisualBasic.Left(file_line, 8)
+                    Loop Until name = "This rec" Or file_line Is Nothing
                     'Array for scanning-----------------------------------
-                    ent_s = ent.ReadLine
-                    If price(0) <> "" Then
-                        ent_n = price(0)
-                        kay = ent_n.Length
-                        ent_n = Microsoft.VisualBasic.Right(ent_n, kay - 8)
-                        Ent_List.Items.Add(ent_n)
+                    file_line = ent.ReadLine
+                    If record_lines(0) <> "" Then
+                        name = record_lines(0)
+                        name_length = name.Length
+                        name = Microsoft.VisualBasic.Right(name, name_length - 8)
+                        Ent_List.Items.Add(name)
                         If Shop_Make.Checked = True Then
-                            Shopping_List.Recipe_List.Items.Add(ent_n)
+                            Shopping_List.Recipe_List.Items.Add(name)
                         End If
                     Else
                         'End If part of overall code
                     End If
-                    vo12 = 0
+                    slot = 0
                     Do
-                        price(vo12) = ""
-                        vo12 = vo12 + 1
-                    Loop Until (vo12 > 99)
+                        record_lines(slot) = ""
+                        slot = slot + 1
+                    Loop Until (slot > 99)
                     cnt = 0
-                Loop While ent_s IsNot Nothing
+                Loop While file_line IsNot Nothing
                 ent.Close()
             End Using
             '----------------------------------------------------------------------------------------------------------
@@ -387,39 +387,39 @@ Public Class Recipe_View
                 If Shop_Make.Checked = True Then
                     Shopping_List.Recipe_List.Items.Add("-------BREAKFAST-------")
                 End If
-                Dim mandia_s As String
-                Dim vo112 As Integer
-                Dim nate_n As String
-                Dim kay6 As Integer
-                mandia_s = brfs.ReadLine
-                mandia_s = brfs.ReadLine
+                Dim file_line As String
+                Dim slot As Integer
+                Dim name As String
+                Dim name_length As Integer
+                file_line = brfs.ReadLine
+                file_line = brfs.ReadLine
                 Do
                     Do
-                        mandia_s = brfs.ReadLine
-                        price(cnt) = mandia_s
+                        file_line = brfs.ReadLine
+                        record_lines(cnt) = file_line
                         cnt = cnt + 1
-                        nate_n = Microsoft.VisualBasic.Left(mandia_s, 8)
-                    Loop Until nate_n = "This rec" Or mandia_s Is Nothing
+                        name = Microsoft.VisualBasic.Left(file_line, 8)
+                    Loop Until name = "This rec" Or file_line Is Nothing
                     'Array for scanning-----------------------------------
-                    mandia_s = brfs.ReadLine
-                    If price(0) <> "" Then
-                        nate_n = price(0)
-                        kay6 = nate_n.Length
-                        nate_n = Microsoft.VisualBasic.Right(nate_n, kay6 - 8)
-                        break_list.Items.Add(nate_n)
+                    file_line = brfs.ReadLine
+                    If record_lines(0) <> "" Then
+                        name = record_lines(0)
+                        name_length = name.Length
+                        name = Microsoft.VisualBasic.Right(name, name_length - 8)
+                        break_list.Items.Add(name)
                         If Shop_Make.Checked = True Then
-                            Shopping_List.Recipe_List.Items.Add(nate_n)
+                            Shopping_List.Recipe_List.Items.Add(name)
                         End If
                     Else
                         'End If part of overall code
                     End If
-                    vo112 = 0
+                    slot = 0
                     Do
-                        price(vo112) = ""
-                        vo112 = vo112 + 1
-                    Loop Until (vo112 > 99)
+                        record_lines(slot) = ""
+                        slot = slot + 1
+                    Loop Until (slot > 99)
                     cnt = 0
-                Loop While mandia_s IsNot Nothing
+                Loop While file_line IsNot Nothing
                 brfs.Close()
             End Using
             '----------------------------------------------------------------------------------------------------------
@@ -433,39 +433,39 @@ Public Class Recipe_View
                 If Shop_Make.Checked = True Then
                     Shopping_List.Recipe_List.Items.Add("-------SANDWICH-------")
                 End If
-                Dim st As String
-                Dim vo1 As Integer
-                Dim smish As String
-                Dim kay3 As Integer
-                st = sa.ReadLine
-                st = sa.ReadLine
+                Dim file_line As String
+                Dim slot As Integer
+                Dim name As String
+                Dim name_length As Integer
+                file_line = sa.ReadLine
+                file_line = sa.ReadLine
                 Do
                     Do
-                        st = sa.ReadLine
-                        price(cnt) = st
+                        file_line = sa.ReadLine
+                        record_lines(cnt) = file_line
                         cnt = cnt + 1
-                        smish = Microsoft.VisualBasic.Left(st, 8)
-                    Loop Until smish = "This rec" Or st Is Nothing
+                        name = Microsoft.VisualBasic.Left(file_line, 8)
+                    Loop Until name = "This rec" Or file_line Is Nothing
                     'Array for scanning-----------------------------------
-                    st = sa.ReadLine
-                    If price(0) <> "" Then
-                        smish = price(0)
-                        kay3 = smish.Length
-                        smish = Microsoft.VisualBasic.Right(smish, kay3 - 8)
-                        Sand_List.Items.Add(smish)
+                    file_line = sa.ReadLine
+                    If record_lines(0) <> "" Then
+                        name = record_lines(0)
+                        name_length = name.Length
+                        name = Microsoft.VisualBasic.Right(name, name_length - 8)
+                        Sand_List.Items.Add(name)
                         If Shop_Make.Checked = True Then
-                            Shopping_List.Recipe_List.Items.Add(smish)
+                            Shopping_List.Recipe_List.Items.Add(name)
                         End If
                     Else
                         'End If part of overall code
                     End If
-                    vo1 = 0
+                    slot = 0
                     Do
-                        price(vo1) = ""
-                        vo1 = vo1 + 1
-                    Loop Until (vo1 > 99)
+                        record_lines(slot) = ""
+                        slot = slot + 1
+                    Loop Until (slot > 99)
                     cnt = 0
-                Loop While st IsNot Nothing
+                Loop While file_line IsNot Nothing
                 sa.Close()
             End Using
 
@@ -480,39 +480,39 @@ Public Class Recipe_View
                 If Shop_Make.Checked = True Then
                     Shopping_List.Recipe_List.Items.Add("-------OTHER-------")
                 End If
-                Dim eri As String
-                Dim vo22 As Integer
-                Dim dercc As String
-                Dim kay23 As Integer
-                eri = another.ReadLine
-                eri = another.ReadLine
+                Dim file_line As String
+                Dim slot As Integer
+                Dim name As String
+                Dim name_length As Integer
+                file_line = another.ReadLine
+                file_line = another.ReadLine
                 Do
                     Do
-                        eri = another.ReadLine
-                        price(cnt) = eri
+                        file_line = another.ReadLine
+                        record_lines(cnt) = file_line
                         cnt = cnt + 1
-                        dercc = Microsoft.VisualBasic.Left(eri, 8)
-                    Loop Until dercc = "This rec" Or eri Is Nothing
+                        name = Microsoft.VisualBasic.Left(file_line, 8)
+                    Loop Until name = "This rec" Or file_line Is Nothing
                     'Array for scanning-----------------------------------
-                    eri = another.ReadLine
-                    If price(0) <> "" Then
-                        dercc = price(0)
-                        kay23 = dercc.Length
-                        dercc = Microsoft.VisualBasic.Right(dercc, kay23 - 8)
-                        other_list.Items.Add(dercc)
+                    file_line = another.ReadLine
+                    If record_lines(0) <> "" Then
+                        name = record_lines(0)
+                        name_length = name.Length
+                        name = Microsoft.VisualBasic.Right(name, name_length - 8)
+                        other_list.Items.Add(name)
                         If Shop_Make.Checked = True Then
-                            Shopping_List.Recipe_List.Items.Add(dercc)
+                            Shopping_List.Recipe_List.Items.Add(name)
                         End If
                     Else
                         'End If part of overall code
                     End If
-                    vo22 = 0
+                    slot = 0
                     Do
-                        price(vo22) = ""
-                        vo22 = vo22 + 1
-                    Loop Until (vo22 > 99)
+                        record_lines(slot) = ""
+                        slot = slot + 1
+                    Loop Until (slot > 99)
                     cnt = 0
-                Loop While eri IsNot Nothing
+                Loop While file_line IsNot Nothing
                 another.Close()
             End Using
             '-------------------------------------------------------------------------------------------
@@ -526,39 +526,39 @@ Public Class Recipe_View
                 If Shop_Make.Checked = True Then
                     Shopping_List.Recipe_List.Items.Add("-------SAUCE-------")
                 End If
-                Dim snam As String
-                Dim vo15 As Integer
-                Dim sneak As String
-                Dim kay48 As Integer
-                snam = sauce.ReadLine
-                snam = sauce.ReadLine
+                Dim file_line As String
+                Dim slot As Integer
+                Dim name As String
+                Dim name_length As Integer
+                file_line = sauce.ReadLine
+                file_line = sauce.ReadLine
                 Do
                     Do
-                        snam = sauce.ReadLine
-                        price(cnt) = snam
+                        file_line = sauce.ReadLine
+                        record_lines(cnt) = file_line
                         cnt = cnt + 1
-                        sneak = Microsoft.VisualBasic.Left(snam, 8)
-                    Loop Until sneak = "This rec" Or snam Is Nothing
+                        name = Microsoft.VisualBasic.Left(file_line, 8)
+                    Loop Until name = "This rec" Or file_line Is Nothing
                     'Array for scanning-----------------------------------
-                    snam = sauce.ReadLine
-                    If price(0) <> "" Then
-                        sneak = price(0)
-                        kay48 = sneak.Length
-                        sneak = Microsoft.VisualBasic.Right(sneak, kay48 - 8)
-                        Sauce_List.Items.Add(sneak)
+                    file_line = sauce.ReadLine
+                    If record_lines(0) <> "" Then
+                        name = record_lines(0)
+                        name_length = name.Length
+                        name = Microsoft.VisualBasic.Right(name, name_length - 8)
+                        Sauce_List.Items.Add(name)
                         If Shop_Make.Checked = True Then
-                            Shopping_List.Recipe_List.Items.Add(sneak)
+                            Shopping_List.Recipe_List.Items.Add(name)
                         End If
                     Else
                         'End If part of overall code
                     End If
-                    vo15 = 0
+                    slot = 0
                     Do
-                        price(vo15) = ""
-                        vo15 = vo15 + 1
-                    Loop Until (vo15 > 99)
+                        record_lines(slot) = ""
+                        slot = slot + 1
+                    Loop Until (slot > 99)
                     cnt = 0
-                Loop While snam IsNot Nothing
+                Loop While file_line IsNot Nothing
                 sauce.Close()
             End Using
             '-------------------------------------------------------------------------------------------
@@ -572,39 +572,39 @@ Public Class Recipe_View
                 If Shop_Make.Checked = True Then
                     Shopping_List.Recipe_List.Items.Add("-------SIDE-------")
                 End If
-                Dim snim As String
-                Dim vo13 As Integer
-                Dim stinky As String
-                Dim kay8 As Integer
-                snim = side.ReadLine
-                snim = side.ReadLine
+                Dim file_line As String
+                Dim slot As Integer
+                Dim name As String
+                Dim name_length As Integer
+                file_line = side.ReadLine
+                file_line = side.ReadLine
                 Do
                     Do
-                        snim = side.ReadLine
-                        price(cnt) = snim
+                        file_line = side.ReadLine
+                        record_lines(cnt) = file_line
                         cnt = cnt + 1
-                        stinky = Microsoft.VisualBasic.Left(snim, 8)
-                    Loop Until stinky = "This rec" Or snim Is Nothing
+                        name = Microsoft.VisualBasic.Left(file_line, 8)
+                    Loop Until name = "This rec" Or file_line Is Nothing
                     'Array for scanning-----------------------------------
-                    snim = side.ReadLine
-                    If price(0) <> "" Then
-                        stinky = price(0)
-                        kay8 = stinky.Length
-                        stinky = Microsoft.VisualBasic.Right(stinky, kay8 - 8)
-                        Side_List.Items.Add(stinky)
+                    file_line = side.ReadLine
+                    If record_lines(0) <> "" Then
+                        name = record_lines(0)
+                        name_length = name.Length
+                        name = Microsoft.VisualBasic.Right(name, name_length - 8)
+                        Side_List.Items.Add(name)
                         If Shop_Make.Checked = True Then
-                            Shopping_List.Recipe_List.Items.Add(stinky)
+                            Shopping_List.Recipe_List.Items.Add(name)
                         End If
                     Else
                         'End If part of overall code
                     End If
-                    vo13 = 0
+                    slot = 0
                     Do
-                        price(vo13) = ""
-                        vo13 = vo13 + 1
-                    Loop Until (vo13 > 99)
+                        record_lines(slot) = ""
+                        slot = slot + 1
+                    Loop Until (slot > 99)
                     cnt = 0
-                Loop While snim IsNot Nothing
+                Loop While file_line IsNot Nothing
                 side.Close()
             End Using
             '-------------------------------------------------------------------------------------------
@@ -669,19 +669,15 @@ Err_Section:
         c = 0
         Dim file As String
         Dim kay As Boolean
-        Dim prende() As String
+        Dim record_lines() As String
         ' There are 1001 slots, as in the load handler's buffer. A longer record runs past the end,
         ' and this handler has no On Error trap.
-        ReDim prende(1000)
+        ReDim record_lines(1000)
         Dim kate As String
         kate = ""
         Dim line As String
-        Dim pda As Integer
-        Dim [lib] As String
-        Dim jer As String
-        jer = vbNewLine
-        Dim kcr As String
-        kcr = "ATTACHED PICTURE:"
+        Dim name_length As Integer
+        Dim name As String
         Dim picn(2) As String
         Dim z As Integer
         z = 0
@@ -693,40 +689,40 @@ Err_Section:
             Do
                 Do
                     file = appet.ReadLine
-                    prende(fowl) = file
+                    record_lines(fowl) = file
                     fowl = fowl + 1
-                    [lib] = Microsoft.VisualBasic.Left(file, 8)
-                Loop Until [lib] = "This rec" Or file Is Nothing
+                    name = Microsoft.VisualBasic.Left(file, 8)
+                Loop Until name = "This rec" Or file Is Nothing
                 ' The two lines after "ATTACHED PICTURE:" are taken as the paths for picture 1 and
                 ' picture 2, matching the layout of the template in SpecCode.
                 For z = 0 To fowl - 1 Step 1
-                    If prende(z) = kcr Then
-                        picn(0) = prende(z + 1)
-                        picn(1) = prende(z + 2)
+                    If record_lines(z) = "ATTACHED PICTURE:" Then
+                        picn(0) = record_lines(z + 1)
+                        picn(1) = record_lines(z + 2)
                     End If
                 Next z
                 file = appet.ReadLine 'This line goes after the recipe has been read in. Basically we overread the All else when we check that last statement.... with
                 'the appet.readline
 
-                If (prende(0) <> "") Then
-                    [lib] = prende(0)
-                    pda = [lib].Length
+                If (record_lines(0) <> "") Then
+                    name = record_lines(0)
+                    name_length = name.Length
                     ' This strip must stay the same as the one in Recipe_View_Load, since the key
                     ' built here is compared with the text that the load put in the list.
-                    [lib] = Microsoft.VisualBasic.Right([lib], pda - 8)
+                    name = Microsoft.VisualBasic.Right(name, name_length - 8)
                     ' This is an exact match on the name. If two records share a name, the first
                     ' one in the file is shown, because kay ends the outer loop.
-                    If [lib] = line Then
+                    If name = line Then
                         For c = 0 To fowl - 1 Step 1
                             ' The shown text runs from the record's first line through the "This
                             ' rec" marker line. The closing line read after the marker is not part
                             ' of it.
-                            kate = kate + prende(c) + jer
+                            kate = kate + record_lines(c) + vbNewLine
                             ' RecipeName has to be set before Recipe.Text is assigned below. That
                             ' assignment fires Recipe_TextChanged, which copies RecipeName into
                             ' Entry_Name. It holds the whole first line of the record, including
                             ' the eight leading characters that the list name drops.
-                            RecipeName = prende(0)
+                            RecipeName = record_lines(0)
                         Next c
                         Recipe.Text = kate
                         kay = True
@@ -748,10 +744,10 @@ Err_Section:
                     'This can't be a place to GO TO a return end sub statement. If you do it closes the program on quit_if
                     'the entries do not end with *** and an ending summary. DO NOT CLOSE RETURN
                 End If
-                ' Clearing only the used part is enough, since fowl goes back to 0 and prende(0)
-                ' is the first slot written for the next record.
+                ' Clearing only the used part is enough, since fowl goes back to 0 and
+                ' record_lines(0) is the first slot written for the next record.
                 For c = 0 To 99 Step 1
-                    prende(c) = ""
+                    record_lines(c) = ""
                 Next c
                 fowl = 0
                 ReDim picn(2)
@@ -801,17 +797,13 @@ Err_Section:
         c = 0
         Dim file As String
         Dim kay As Boolean
-        Dim prende() As String
-        ReDim prende(1000)
+        Dim record_lines() As String
+        ReDim record_lines(1000)
         Dim kate As String
         kate = ""
         Dim line As String
-        Dim pda As Integer
-        Dim [lib] As String
-        Dim jer As String
-        jer = vbNewLine
-        Dim kcr As String
-        kcr = "ATTACHED PICTURE:"
+        Dim name_length As Integer
+        Dim name As String
         Dim picn(2) As String
         Dim z As Integer
         z = 0
@@ -823,27 +815,27 @@ Err_Section:
             Do
                 Do
                     file = appet.ReadLine
-                    prende(fowl) = file
+                    record_lines(fowl) = file
                     fowl = fowl + 1
-                    [lib] = Microsoft.VisualBasic.Left(file, 8)
-                Loop Until [lib] = "This rec" Or file Is Nothing
+                    name = Microsoft.VisualBasic.Left(file, 8)
+                Loop Until name = "This rec" Or file Is Nothing
                 For z = 0 To fowl - 1 Step 1
-                    If prende(z) = kcr Then
-                        picn(0) = prende(z + 1)
-                        picn(1) = prende(z + 2)
+                    If record_lines(z) = "ATTACHED PICTURE:" Then
+                        picn(0) = record_lines(z + 1)
+                        picn(1) = record_lines(z + 2)
                     End If
                 Next z
                 file = appet.ReadLine 'This line goes after the recipe has been read in. Basically we overread the All else when we check that last statement.... with
                 'the appet.readline
 
-                If (prende(0) <> "") Then
-                    [lib] = prende(0)
-                    pda = [lib].Length
-                    [lib] = Microsoft.VisualBasic.Right([lib], pda - 8)
-                    If [lib] = line Then
+                If (record_lines(0) <> "") Then
+                    name = record_lines(0)
+                    name_length = name.Length
+                    name = Microsoft.VisualBasic.Right(name, name_length - 8)
+                    If name = line Then
                         For c = 0 To fowl - 1 Step 1
-                            kate = kate + prende(c) + jer
-                            RecipeName = prende(0)
+                            kate = kate + record_lines(c) + vbNewLine
+                            RecipeName = record_lines(0)
                         Next c
                         Recipe.Text = kate
                         kay = True
@@ -864,7 +856,7 @@ Err_Section:
                     'the entries do not end with *** and an ending summary. DO NOT CLOSE RETURN
                 End If
                 For c = 0 To 99 Step 1
-                    prende(c) = ""
+                    record_lines(c) = ""
                 Next c
                 fowl = 0
                 ReDim picn(2)
@@ -882,17 +874,13 @@ Err_Section:
         c = 0
         Dim file As String
         Dim kay As Boolean
-        Dim prende() As String
-        ReDim prende(1000)
+        Dim record_lines() As String
+        ReDim record_lines(1000)
         Dim kate As String
         kate = ""
         Dim line As String
-        Dim pda As Integer
-        Dim [lib] As String
-        Dim jer As String
-        jer = vbNewLine
-        Dim kcr As String
-        kcr = "ATTACHED PICTURE:"
+        Dim name_length As Integer
+        Dim name As String
         Dim picn(2) As String
         Dim z As Integer
         z = 0
@@ -904,27 +892,27 @@ Err_Section:
             Do
                 Do
                     file = appet.ReadLine
-                    prende(fowl) = file
+                    record_lines(fowl) = file
                     fowl = fowl + 1
-                    [lib] = Microsoft.VisualBasic.Left(file, 8)
-                Loop Until [lib] = "This rec" Or file Is Nothing
+                    name = Microsoft.VisualBasic.Left(file, 8)
+                Loop Until name = "This rec" Or file Is Nothing
                 For z = 0 To fowl - 1 Step 1
-                    If prende(z) = kcr Then
-                        picn(0) = prende(z + 1)
-                        picn(1) = prende(z + 2)
+                    If record_lines(z) = "ATTACHED PICTURE:" Then
+                        picn(0) = record_lines(z + 1)
+                        picn(1) = record_lines(z + 2)
                     End If
                 Next z
                 file = appet.ReadLine 'This line goes after the recipe has been read in. Basically we overread the All else when we check that last statement.... with
                 'the appet.readline
 
-                If (prende(0) <> "") Then
-                    [lib] = prende(0)
-                    pda = [lib].Length
-                    [lib] = Microsoft.VisualBasic.Right([lib], pda - 8)
-                    If [lib] = line Then
+                If (record_lines(0) <> "") Then
+                    name = record_lines(0)
+                    name_length = name.Length
+                    name = Microsoft.VisualBasic.Right(name, name_length - 8)
+                    If name = line Then
                         For c = 0 To fowl - 1 Step 1
-                            kate = kate + prende(c) + jer
-                            RecipeName = prende(0)
+                            kate = kate + record_lines(c) + vbNewLine
+                            RecipeName = record_lines(0)
                         Next c
                         Recipe.Text = kate
                         kay = True
@@ -945,7 +933,7 @@ Err_Section:
                     'the entries do not end with *** and an ending summary. DO NOT CLOSE RETURN
                 End If
                 For c = 0 To 99 Step 1
-                    prende(c) = ""
+                    record_lines(c) = ""
                 Next c
                 fowl = 0
                 ReDim picn(2)
@@ -963,17 +951,13 @@ Err_Section:
         c = 0
         Dim file As String
         Dim kay As Boolean
-        Dim prende() As String
-        ReDim prende(1000)
+        Dim record_lines() As String
+        ReDim record_lines(1000)
         Dim kate As String
         kate = ""
         Dim line As String
-        Dim pda As Integer
-        Dim [lib] As String
-        Dim jer As String
-        jer = vbNewLine
-        Dim kcr As String
-        kcr = "ATTACHED PICTURE:"
+        Dim name_length As Integer
+        Dim name As String
         Dim picn(2) As String
         Dim z As Integer
         z = 0
@@ -985,27 +969,27 @@ Err_Section:
             Do
                 Do
                     file = appet.ReadLine
-                    prende(fowl) = file
+                    record_lines(fowl) = file
                     fowl = fowl + 1
-                    [lib] = Microsoft.VisualBasic.Left(file, 8)
-                Loop Until [lib] = "This rec" Or file Is Nothing
+                    name = Microsoft.VisualBasic.Left(file, 8)
+                Loop Until name = "This rec" Or file Is Nothing
                 For z = 0 To fowl - 1 Step 1
-                    If prende(z) = kcr Then
-                        picn(0) = prende(z + 1)
-                        picn(1) = prende(z + 2)
+                    If record_lines(z) = "ATTACHED PICTURE:" Then
+                        picn(0) = record_lines(z + 1)
+                        picn(1) = record_lines(z + 2)
                     End If
                 Next z
                 file = appet.ReadLine 'This line goes after the recipe has been read in. Basically we overread the All else when we check that last statement.... with
                 'the appet.readline
 
-                If (prende(0) <> "") Then
-                    [lib] = prende(0)
-                    pda = [lib].Length
-                    [lib] = Microsoft.VisualBasic.Right([lib], pda - 8)
-                    If [lib] = line Then
+                If (record_lines(0) <> "") Then
+                    name = record_lines(0)
+                    name_length = name.Length
+                    name = Microsoft.VisualBasic.Right(name, name_length - 8)
+                    If name = line Then
                         For c = 0 To fowl - 1 Step 1
-                            kate = kate + prende(c) + jer
-                            RecipeName = prende(0)
+                            kate = kate + record_lines(c) + vbNewLine
+                            RecipeName = record_lines(0)
                         Next c
                         Recipe.Text = kate
                         kay = True
@@ -1026,7 +1010,7 @@ Err_Section:
                     'the entries do not end with *** and an ending summary. DO NOT CLOSE RETURN
                 End If
                 For c = 0 To 99 Step 1
-                    prende(c) = ""
+                    record_lines(c) = ""
                 Next c
                 fowl = 0
                 ReDim picn(2)
@@ -1044,17 +1028,13 @@ Err_Section:
         c = 0
         Dim file As String
         Dim kay As Boolean
-        Dim prende() As String
-        ReDim prende(1000)
+        Dim record_lines() As String
+        ReDim record_lines(1000)
         Dim kate As String
         kate = ""
         Dim line As String
-        Dim pda As Integer
-        Dim [lib] As String
-        Dim jer As String
-        jer = vbNewLine
-        Dim kcr As String
-        kcr = "ATTACHED PICTURE:"
+        Dim name_length As Integer
+        Dim name As String
         Dim picn(2) As String
         Dim z As Integer
         z = 0
@@ -1066,27 +1046,27 @@ Err_Section:
             Do
                 Do
                     file = appet.ReadLine
-                    prende(fowl) = file
+                    record_lines(fowl) = file
                     fowl = fowl + 1
-                    [lib] = Microsoft.VisualBasic.Left(file, 8)
-                Loop Until [lib] = "This rec" Or file Is Nothing
+                    name = Microsoft.VisualBasic.Left(file, 8)
+                Loop Until name = "This rec" Or file Is Nothing
                 For z = 0 To fowl - 1 Step 1
-                    If prende(z) = kcr Then
-                        picn(0) = prende(z + 1)
-                        picn(1) = prende(z + 2)
+                    If record_lines(z) = "ATTACHED PICTURE:" Then
+                        picn(0) = record_lines(z + 1)
+                        picn(1) = record_lines(z + 2)
                     End If
                 Next z
                 file = appet.ReadLine 'This line goes after the recipe has been read in. Basically we overread the All else when we check that last statement.... with
                 'the appet.readline
 
-                If (prende(0) <> "") Then
-                    [lib] = prende(0)
-                    pda = [lib].Length
-                    [lib] = Microsoft.VisualBasic.Right([lib], pda - 8)
-                    If [lib] = line Then
+                If (record_lines(0) <> "") Then
+                    name = record_lines(0)
+                    name_length = name.Length
+                    name = Microsoft.VisualBasic.Right(name, name_length - 8)
+                    If name = line Then
                         For c = 0 To fowl - 1 Step 1
-                            kate = kate + prende(c) + jer
-                            RecipeName = prende(0)
+                            kate = kate + record_lines(c) + vbNewLine
+                            RecipeName = record_lines(0)
                         Next c
                         Recipe.Text = kate
                         kay = True
@@ -1107,7 +1087,7 @@ Err_Section:
                     'the entries do not end with *** and an ending summary. DO NOT CLOSE RETURN
                 End If
                 For c = 0 To 99 Step 1
-                    prende(c) = ""
+                    record_lines(c) = ""
                 Next c
                 fowl = 0
                 ReDim picn(2)
@@ -1125,17 +1105,13 @@ Err_Section:
         c = 0
         Dim file As String
         Dim kay As Boolean
-        Dim prende() As String
-        ReDim prende(1000)
+        Dim record_lines() As String
+        ReDim record_lines(1000)
         Dim kate As String
         kate = ""
         Dim line As String
-        Dim pda As Integer
-        Dim [lib] As String
-        Dim jer As String
-        jer = vbNewLine
-        Dim kcr As String
-        kcr = "ATTACHED PICTURE:"
+        Dim name_length As Integer
+        Dim name As String
         Dim picn(2) As String
         Dim z As Integer
         z = 0
@@ -1147,27 +1123,27 @@ Err_Section:
             Do
                 Do
                     file = appet.ReadLine
-                    prende(fowl) = file
+                    record_lines(fowl) = file
                     fowl = fowl + 1
-                    [lib] = Microsoft.VisualBasic.Left(file, 8)
-                Loop Until [lib] = "This rec" Or file Is Nothing
+                    name = Microsoft.VisualBasic.Left(file, 8)
+                Loop Until name = "This rec" Or file Is Nothing
                 For z = 0 To fowl - 1 Step 1
-                    If prende(z) = kcr Then
-                        picn(0) = prende(z + 1)
-                        picn(1) = prende(z + 2)
+                    If record_lines(z) = "ATTACHED PICTURE:" Then
+                        picn(0) = record_lines(z + 1)
+                        picn(1) = record_lines(z + 2)
                     End If
                 Next z
                 file = appet.ReadLine 'This line goes after the recipe has been read in. Basically we overread the All else when we check that last statement.... with
                 'the appet.readline
 
-                If (prende(0) <> "") Then
-                    [lib] = prende(0)
-                    pda = [lib].Length
-                    [lib] = Microsoft.VisualBasic.Right([lib], pda - 8)
-                    If [lib] = line Then
+                If (record_lines(0) <> "") Then
+                    name = record_lines(0)
+                    name_length = name.Length
+                    name = Microsoft.VisualBasic.Right(name, name_length - 8)
+                    If name = line Then
                         For c = 0 To fowl - 1 Step 1
-                            kate = kate + prende(c) + jer
-                            RecipeName = prende(0)
+                            kate = kate + record_lines(c) + vbNewLine
+                            RecipeName = record_lines(0)
                         Next c
                         Recipe.Text = kate
                         kay = True
@@ -1188,7 +1164,7 @@ Err_Section:
                     'the entries do not end with *** and an ending summary. DO NOT CLOSE RETURN
                 End If
                 For c = 0 To 99 Step 1
-                    prende(c) = ""
+                    record_lines(c) = ""
                 Next c
                 fowl = 0
                 ReDim picn(2)
@@ -1206,17 +1182,13 @@ Err_Section:
         c = 0
         Dim file As String
         Dim kay As Boolean
-        Dim prende() As String
-        ReDim prende(1000)
+        Dim record_lines() As String
+        ReDim record_lines(1000)
         Dim kate As String
         kate = ""
         Dim line As String
-        Dim pda As Integer
-        Dim [lib] As String
-        Dim jer As String
-        jer = vbNewLine
-        Dim kcr As String
-        kcr = "ATTACHED PICTURE:"
+        Dim name_length As Integer
+        Dim name As String
         Dim picn(2) As String
         Dim z As Integer
         z = 0
@@ -1228,27 +1200,27 @@ Err_Section:
             Do
                 Do
                     file = appet.ReadLine
-                    prende(fowl) = file
+                    record_lines(fowl) = file
                     fowl = fowl + 1
-                    [lib] = Microsoft.VisualBasic.Left(file, 8)
-                Loop Until [lib] = "This rec" Or file Is Nothing
+                    name = Microsoft.VisualBasic.Left(file, 8)
+                Loop Until name = "This rec" Or file Is Nothing
                 For z = 0 To fowl - 1 Step 1
-                    If prende(z) = kcr Then
-                        picn(0) = prende(z + 1)
-                        picn(1) = prende(z + 2)
+                    If record_lines(z) = "ATTACHED PICTURE:" Then
+                        picn(0) = record_lines(z + 1)
+                        picn(1) = record_lines(z + 2)
                     End If
                 Next z
                 file = appet.ReadLine 'This line goes after the recipe has been read in. Basically we overread the All else when we check that last statement.... with
                 'the appet.readline
 
-                If (prende(0) <> "") Then
-                    [lib] = prende(0)
-                    pda = [lib].Length
-                    [lib] = Microsoft.VisualBasic.Right([lib], pda - 8)
-                    If [lib] = line Then
+                If (record_lines(0) <> "") Then
+                    name = record_lines(0)
+                    name_length = name.Length
+                    name = Microsoft.VisualBasic.Right(name, name_length - 8)
+                    If name = line Then
                         For c = 0 To fowl - 1 Step 1
-                            kate = kate + prende(c) + jer
-                            RecipeName = prende(0)
+                            kate = kate + record_lines(c) + vbNewLine
+                            RecipeName = record_lines(0)
                         Next c
                         Recipe.Text = kate
                         kay = True
@@ -1269,7 +1241,7 @@ Err_Section:
                     'the entries do not end with *** and an ending summary. DO NOT CLOSE RETURN
                 End If
                 For c = 0 To 99 Step 1
-                    prende(c) = ""
+                    record_lines(c) = ""
                 Next c
                 fowl = 0
                 ReDim picn(2)
@@ -1325,17 +1297,13 @@ Err_trap:
         c = 0
         Dim file As String
         Dim kay As Boolean
-        Dim prende() As String
-        ReDim prende(1000)
+        Dim record_lines() As String
+        ReDim record_lines(1000)
         Dim kate As String
         kate = ""
         Dim line As String
-        Dim pda As Integer
-        Dim [lib] As String
-        Dim jer As String
-        jer = vbNewLine
-        Dim kcr As String
-        kcr = "ATTACHED PICTURE:"
+        Dim name_length As Integer
+        Dim name As String
         Dim picn(2) As String
         Dim z As Integer
         z = 0
@@ -1347,27 +1315,27 @@ Err_trap:
             Do
                 Do
                     file = appet.ReadLine
-                    prende(fowl) = file
+                    record_lines(fowl) = file
                     fowl = fowl + 1
-                    [lib] = Microsoft.VisualBasic.Left(file, 8)
-                Loop Until [lib] = "This rec" Or file Is Nothing
+                    name = Microsoft.VisualBasic.Left(file, 8)
+                Loop Until name = "This rec" Or file Is Nothing
                 For z = 0 To fowl - 1 Step 1
-                    If prende(z) = kcr Then
-                        picn(0) = prende(z + 1)
-                        picn(1) = prende(z + 2)
+                    If record_lines(z) = "ATTACHED PICTURE:" Then
+                        picn(0) = record_lines(z + 1)
+                        picn(1) = record_lines(z + 2)
                     End If
                 Next z
                 file = appet.ReadLine 'This line goes after the recipe has been read in. Basically we overread the All else when we check that last statement.... with
                 'the appet.readline
 
-                If (prende(0) <> "") Then
-                    [lib] = prende(0)
-                    pda = [lib].Length
-                    [lib] = Microsoft.VisualBasic.Right([lib], pda - 8)
-                    If [lib] = line Then
+                If (record_lines(0) <> "") Then
+                    name = record_lines(0)
+                    name_length = name.Length
+                    name = Microsoft.VisualBasic.Right(name, name_length - 8)
+                    If name = line Then
                         For c = 0 To fowl - 1 Step 1
-                            kate = kate + prende(c) + jer
-                            RecipeName = prende(0)
+                            kate = kate + record_lines(c) + vbNewLine
+                            RecipeName = record_lines(0)
                         Next c
                         Recipe.Text = kate
                         kay = True
@@ -1388,7 +1356,7 @@ Err_trap:
                     'the entries do not end with *** and an ending summary. DO NOT CLOSE RETURN
                 End If
                 For c = 0 To 99 Step 1
-                    prende(c) = ""
+                    record_lines(c) = ""
                 Next c
                 fowl = 0
                 ReDim picn(2)
@@ -1404,17 +1372,13 @@ Err_trap:
         c = 0
         Dim file As String
         Dim kay As Boolean
-        Dim prende() As String
-        ReDim prende(1000)
+        Dim record_lines() As String
+        ReDim record_lines(1000)
         Dim kate As String
         kate = ""
         Dim line As String
-        Dim pda As Integer
-        Dim [lib] As String
-        Dim jer As String
-        jer = vbNewLine
-        Dim kcr As String
-        kcr = "ATTACHED PICTURE:"
+        Dim name_length As Integer
+        Dim name As String
         Dim picn(2) As String
         Dim z As Integer
         z = 0
@@ -1426,27 +1390,27 @@ Err_trap:
             Do
                 Do
                     file = appet.ReadLine
-                    prende(fowl) = file
+                    record_lines(fowl) = file
                     fowl = fowl + 1
-                    [lib] = Microsoft.VisualBasic.Left(file, 8)
-                Loop Until [lib] = "This rec" Or file Is Nothing
+                    name = Microsoft.VisualBasic.Left(file, 8)
+                Loop Until name = "This rec" Or file Is Nothing
                 For z = 0 To fowl - 1 Step 1
-                    If prende(z) = kcr Then
-                        picn(0) = prende(z + 1)
-                        picn(1) = prende(z + 2)
+                    If record_lines(z) = "ATTACHED PICTURE:" Then
+                        picn(0) = record_lines(z + 1)
+                        picn(1) = record_lines(z + 2)
                     End If
                 Next z
                 file = appet.ReadLine 'This line goes after the recipe has been read in. Basically we overread the All else when we check that last statement.... with
                 'the appet.readline
 
-                If (prende(0) <> "") Then
-                    [lib] = prende(0)
-                    pda = [lib].Length
-                    [lib] = Microsoft.VisualBasic.Right([lib], pda - 8)
-                    If [lib] = line Then
+                If (record_lines(0) <> "") Then
+                    name = record_lines(0)
+                    name_length = name.Length
+                    name = Microsoft.VisualBasic.Right(name, name_length - 8)
+                    If name = line Then
                         For c = 0 To fowl - 1 Step 1
-                            kate = kate + prende(c) + jer
-                            RecipeName = prende(0)
+                            kate = kate + record_lines(c) + vbNewLine
+                            RecipeName = record_lines(0)
                         Next c
                         Recipe.Text = kate
                         kay = True
@@ -1467,7 +1431,7 @@ Err_trap:
                     'the entries do not end with *** and an ending summary. DO NOT CLOSE RETURN
                 End If
                 For c = 0 To 99 Step 1
-                    prende(c) = ""
+                    record_lines(c) = ""
                 Next c
                 fowl = 0
                 ReDim picn(2)
@@ -1666,17 +1630,13 @@ local_err:
         c = 0
         Dim file As String
         Dim kay As Boolean
-        Dim prende() As String
-        ReDim prende(1000)
+        Dim record_lines() As String
+        ReDim record_lines(1000)
         Dim kate As String
         kate = ""
         Dim line As String
-        Dim pda As Integer
-        Dim [lib] As String
-        Dim jer As String
-        jer = vbNewLine
-        Dim kcr As String
-        kcr = "ATTACHED PICTURE:"
+        Dim name_length As Integer
+        Dim name As String
         Dim picn(2) As String
         Dim z As Integer
         z = 0
@@ -1690,27 +1650,27 @@ local_err:
             Do
                 Do
                     file = appet.ReadLine
-                    prende(fowl) = file
+                    record_lines(fowl) = file
                     fowl = fowl + 1
-                    [lib] = Microsoft.VisualBasic.Left(file, 8)
-                Loop Until [lib] = "This rec" Or file Is Nothing
+                    name = Microsoft.VisualBasic.Left(file, 8)
+                Loop Until name = "This rec" Or file Is Nothing
                 For z = 0 To fowl - 1 Step 1
-                    If prende(z) = kcr Then
-                        picn(0) = prende(z + 1)
-                        picn(1) = prende(z + 2)
+                    If record_lines(z) = "ATTACHED PICTURE:" Then
+                        picn(0) = record_lines(z + 1)
+                        picn(1) = record_lines(z + 2)
                     End If
                 Next z
                 file = appet.ReadLine 'This line goes after the recipe has been read in. Basically we overread the All else when we check that last statement.... with
                 'the appet.readline
 
-                If (prende(0) <> "") Then
-                    [lib] = prende(0)
-                    pda = [lib].Length
-                    [lib] = Microsoft.VisualBasic.Right([lib], pda - 8)
-                    If [lib] = line Then
+                If (record_lines(0) <> "") Then
+                    name = record_lines(0)
+                    name_length = name.Length
+                    name = Microsoft.VisualBasic.Right(name, name_length - 8)
+                    If name = line Then
                         For c = 0 To fowl - 1 Step 1
-                            kate = kate + prende(c) + jer
-                            RecipeName = prende(0)
+                            kate = kate + record_lines(c) + vbNewLine
+                            RecipeName = record_lines(0)
                         Next c
                         Recipe.Text = kate
                         kay = True
@@ -1731,7 +1691,7 @@ local_err:
                     'the entries do not end with *** and an ending summary. DO NOT CLOSE RETURN
                 End If
                 For c = 0 To 99 Step 1
-                    prende(c) = ""
+                    record_lines(c) = ""
                 Next c
                 fowl = 0
                 ReDim picn(2)
