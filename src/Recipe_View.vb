@@ -634,8 +634,8 @@ Public Class Recipe_View
         Dim number As Integer
         ' Total of all ten list counts, split over two statements. For example, 4 appetizers, 6
         ' desserts and nothing else gives 10.
-        number = CInt((CDbl(Val(App_List.Items.Count)) + CDbl(Val(Dess_List.Items.Count)) + CDbl(Val(Drink_List.Items.Count)) + CDbl(Val(Ent_List.Items.Count)) + CDbl(Val(break_list.Items.Count)) + CDbl(Val(Sand_List.Items.Count)) + CDbl(Val(Sauce_List.Items.Count))))
-        number = CInt((CDbl(number) + CDbl(Val(Side_List.Items.Count)) + CDbl(Val(other_list.Items.Count)) + CDbl(Val(CrockList.Items.Count))))
+        number = App_List.Items.Count + Dess_List.Items.Count + Drink_List.Items.Count + Ent_List.Items.Count + break_list.Items.Count + Sand_List.Items.Count + Sauce_List.Items.Count
+        number = number + Side_List.Items.Count + other_list.Items.Count + CrockList.Items.Count
         ' Appends to the label's existing text, so after one load it reads "Overall Recipe Count:
         ' 10".
         ov_al_cnt.Text = ov_al_cnt.Text + " " + CStr(number)
@@ -651,8 +651,6 @@ Public Class Recipe_View
 ' Any error in the load ends up here. Everything after the failing step is skipped, including the
 ' counts and the ACTIVE2 check.
 Err_Section:
-        Dim err_me As Integer
-        err_me = Err.Number
         MsgBox("An error # " + CStr(Err.Number) + " has occurred. this occurs during " + Err.Description)
         Exit Sub
     End Sub
@@ -1477,46 +1475,38 @@ local_err:
     ''' </summary>
     Private Function Import2Converter(ByVal Filename As String)
         On Error GoTo local_err
-        Dim spf As New StreamReader(Filename) 'This is the file location that is passed to the function under the import recipe button code segment
-        Dim x, v, grow As Integer
+        Dim import_file As New StreamReader(Filename) 'This is the file location that is passed to the function under the import recipe button code segment
+        Dim x, grow As Integer
         Dim temp(1000)
-        Dim work(100)
         Dim c As Integer = 0
-        Dim reader As Integer = 0
-        Dim othr As String
-        Dim lne As String
-        Dim ver As String = vbNewLine
+        Dim title As String
+        Dim file_line As String
         Dim dist As Integer = 12
-        Dim gen As Integer = 0
-        Dim erector(100)
-        Dim price(500)
+        Dim ingredient_lines(100)
+        Dim directions(500)
         Dim item As Integer = 0
         Dim goal As Integer = 0
         Dim dsm(3)
         Dim c_tr As String = "variables declared"
         ' The title line is held apart, so temp(0) is the second line of the file and temp(11) the
         ' 13th.
-        othr = spf.ReadLine
+        title = import_file.ReadLine
         ' Reads to end of file and stores the final Nothing too. A file over 1001 lines runs past
         ' temp and goes to local_err.
         Do
-            lne = spf.ReadLine
-            temp(c) = lne
+            file_line = import_file.ReadLine
+            temp(c) = file_line
             c = c + 1
-        Loop Until lne Is Nothing '---------------------------------Temp in numbers 0-(Lineby#-1)
+        Loop Until file_line Is Nothing '---------------------------------Temp in numbers 0-(Lineby#-1)
         '----------------------------------------------------------------2/27/2013----------------------------
-        '------------Attaching pictures to this file--------
-        ver = othr & "; " & temp(0) & "; " & temp(1) & "; " & temp(2) & "; " & temp(3) & "; " & temp(4) & "; " & temp(5) & "; " & temp(6) & vbNewLine & "; " & temp(7)
-        ver = ver & temp(8) & "; " & temp(9) & "; " & temp(10)
-        ver = ver & temp(11)
-        'end of picture check-----------
         c_tr = "message defined"
         dsm(0) = 12
         ' The body runs before the test, so temp(11) is always taken. After that each next line is
         ' taken until the one checked is the separator, which is not stored. If no separator
-        ' follows, the loop runs off the end of temp or erector and the error goes to local_err.
+        ' follows, the loop runs off the end of temp or ingredient_lines and the error goes to
+        ' local_err.
         Do
-            erector(item) = temp(dist - 1)
+            ingredient_lines(item) = temp(dist - 1)
             item = item + 1
             dist = dist + 1
         Loop While temp(dist - 1) <> "--------------------------------------------"
@@ -1525,35 +1515,28 @@ local_err:
         ' Collects the lines after the separator. This time the next separator line is stored too,
         ' when the loop stops on it.
         Do
-            price(goal) = (temp(dist))
+            directions(goal) = temp(dist)
             goal = goal + 1
             dist = dist + 1
         Loop While temp(dist - 1) <> "--------------------------------------------"
         dsm(2) = dist
-        For v = 0 To dsm(1) - dsm(0) Step 1
-        Next v
-        For v = 0 To dsm(2) - dsm(1) Step 1
-        Next v
         c_tr = "Ingredients and Directions Filled,figuring array spots, ..."
 
         ' x is the number of ingredient lines. For example, a separator at temp(15) stores
         ' temp(11) to temp(14), leaves dsm(1) at 16, and makes x 16 - 12 = 4.
         x = dsm(1) - dsm(0)
-        reader = dsm(2) - dsm(1)
         For grow = 0 To x - 1 Step 1
-            c_tr = "Splitting " & erector(grow) & " by spaces."
+            c_tr = "Splitting " & ingredient_lines(grow) & " by spaces."
             ' Each ingredient line is sent on its own, and "INGRED" selects the ingredient split
             ' in SplitNSend.
-            Call SplitNSend(CStr(erector(grow)), CStr(x - 1), "INGRED")
-            c_tr = "Done Splitting String = " & erector(grow)
+            Call SplitNSend(ingredient_lines(grow), x - 1, "INGRED")
+            c_tr = "Done Splitting String = " & ingredient_lines(grow)
         Next grow
-        spf.Close()
+        import_file.Close()
         MsgBox("Please remember to set your yield at the top of the conversion form.", vbOKOnly, "Chef's Dream")
         Exit Function
 local_err:
-        Dim errNum As Integer
-        errNum = Err.Number
-        If spf IsNot Nothing Then spf.Close()
+        If import_file IsNot Nothing Then import_file.Close()
         ' c_tr names the last stage reached, which narrows down where the error came from.
         MsgBox("An error occurred in the Import 2 converter Function. Error # " + CStr(Err.Number) + ". This means " + Err.Description + ". The Error Tracker states " + c_tr + ". Array Indices are (d=" + CStr(grow) + "; b=" + CStr(x))
         Exit Function
@@ -1566,13 +1549,11 @@ local_err:
     ''' </summary>
     Private Function SplitNSend(ByVal ObjectString As String, ByVal LengthofArray As String, ByVal MOVE As String)
         On Error GoTo local_err
-        Dim kay_bus As String
-        Dim busted_1(500), busted_2(500) As String
+        Dim entry As String
+        Dim busted_1(500) As String
         ' The split is on single spaces only. Two spaces in a row make an empty word and push the
         ' later words along by one slot.
         busted_1 = ObjectString.Split(" "c)
-        'need an error tracking function to make chases easier to run
-        Dim Errtrk As String
         Select Case MOVE
             Case "INGRED"
                 ' The item name is built before anything is added. A line with fewer than four
@@ -1580,15 +1561,12 @@ local_err:
                 ' the three lists stay in step. For example, "2 cups brown sugar" adds "brown
                 ' sugar", "2" and "cups", "1 cup flour" adds nothing, and any words past the
                 ' fourth are dropped.
-                kay_bus = busted_1(2) + " " + busted_1(3)
-                Errtrk = "Adding Information, busted_1(2) & busted_1(3) to Converter Form. Add 2 Convert =" + kay_bus
-                Converter.Item.Items.Add(kay_bus)
-                kay_bus = busted_1(0)
-                Errtrk = "busted_1(2) & busted_1(3) added. Adding Busted_1(0) to Converter Form. Add 2 Convert =" + kay_bus
-                Converter.Amount.Items.Add(kay_bus)
-                kay_bus = busted_1(1)
-                Errtrk = "busted_1(0) added. Adding Busted_1(1) to Converter Form. Add 2 Convert =" + kay_bus
-                Converter.Measurement.Items.Add(kay_bus)
+                entry = busted_1(2) + " " + busted_1(3)
+                Converter.Item.Items.Add(entry)
+                entry = busted_1(0)
+                Converter.Amount.Items.Add(entry)
+                entry = busted_1(1)
+                Converter.Measurement.Items.Add(entry)
         End Select
         ' Entry_Name holds the whole first line of the shown record, prefix included, or its
         ' starting caption if no recipe was opened. Show runs once for every ingredient line.
@@ -1616,9 +1594,7 @@ local_err:
     End Sub
 
     Private Sub show_recipe_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles show_recipe.Click
-        Dim space As String
-        space = vbNewLine
-        MsgBox("Full Recipe Text : " + space + Recipe.Text + space + "END!!!!!", vbInformation, "Full Recipe Text")
+        MsgBox("Full Recipe Text : " + vbNewLine + Recipe.Text + vbNewLine + "END!!!!!", vbInformation, "Full Recipe Text")
     End Sub
 
     ''' <summary>
@@ -1735,18 +1711,16 @@ local_err:
         record.Close()
         Dim choiced, which_line As String
         Do
-            ' 7 is MsgBoxResult.No, which ends the inspection before a line is asked for.
+            ' No ends the inspection before a line is asked for.
             choiced = MsgBox("Would you like to inspect a specific line?", MsgBoxStyle.YesNo, "Inspect Array")
-            If choiced = 7 Then Exit Do
+            If choiced = vbNo Then Exit Do
             which_line = InputBox("Please enter the line you would like to see.", "Line specification")
             ' A non-numeric or out-of-range entry makes the lookup fail and jumps to local_err,
             ' which ends the inspection. A number past the end of the file shows an empty value.
             MsgBox("Array Entry # " + which_line + " reads as ''" + file_array(CInt(which_line)) + "'' ...looping...")
-        Loop Until choiced = 7
+        Loop Until choiced = vbNo
         Exit Sub
 local_err:
-        Dim errn As Integer
-        errn = Err.Number
         record.Close()
         MsgBox("An error # " + CStr(Err.Number) + " has occurred. This means " + Err.Description)
         Exit Sub
@@ -1758,10 +1732,7 @@ local_err:
     ''' placeholders until they are replaced by paths.
     ''' </summary>
     Private Sub PicNFO_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PicNFO.Click
-        Dim resp As String
-        Dim lb As String
-        lb = vbNewLine
-        resp = MsgBox("If you have been using a version prior to release 2.9.0.0., the inclusion of pictures was not available. In order to include pictures in your file, you need to add a specific set of lines to each of your recipe. The code will appear after you click this ''OK'' button. Please copy the set of lines and paste them into each recipe above the line" + lb + lb + "--------------------------------------------" + lb + "This recipe was saved on ..." + lb + "--------------------------------------------" + lb + lb + "Once this step is completed, alter the line reading ''Double-click to set picture X'' to the path of the picture you are wanting to use.")
+        MsgBox("If you have been using a version prior to release 2.9.0.0., the inclusion of pictures was not available. In order to include pictures in your file, you need to add a specific set of lines to each of your recipe. The code will appear after you click this ''OK'' button. Please copy the set of lines and paste them into each recipe above the line" + vbNewLine + vbNewLine + "--------------------------------------------" + vbNewLine + "This recipe was saved on ..." + vbNewLine + "--------------------------------------------" + vbNewLine + vbNewLine + "Once this step is completed, alter the line reading ''Double-click to set picture X'' to the path of the picture you are wanting to use.")
         ' SpecCode starts hidden; showing it lets the user copy the template.
         SpecCode.Visible = True
     End Sub
