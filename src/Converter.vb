@@ -17,15 +17,14 @@ Public Class Converter
 
 
     Private Sub Add_ingredient_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Add_ingredient.Click
-        Dim l, m As String
+        Dim m As String
         Dim q As Object
         Dim n As Integer
         Dim strResponses As String
         Dim Other = ""
-        l = Chr(13) & Chr(10)
         m = InputBox("Please enter the name of the ingredient.", "Ingredient Name...")
         q = InputBox("Please enter the quantity in decimal format. 3/4 = 0.75 or 1/8 = 0.125 or 1/3 = 0.333 or 1/16 =.0625", "Quantity of : " & m)
-        strResponses = "Please enter the unit by selecting from the following options: " & l & l & "  1 - Tablespoon ; 2 - Teaspoon ; 3 - Ounce ; 4 - Cups ; 5 - Pinch ; 6 - Quarts ; 7 - Grams ; 8 - Other" & l & " Please select a numbered option to define your measurement type."
+        strResponses = "Please enter the unit by selecting from the following options: " & vbCrLf & vbCrLf & "  1 - Tablespoon ; 2 - Teaspoon ; 3 - Ounce ; 4 - Cups ; 5 - Pinch ; 6 - Quarts ; 7 - Grams ; 8 - Other" & vbCrLf & " Please select a numbered option to define your measurement type."
         n = Val(InputBox(strResponses))
         If n = 8 Then
             Other = InputBox("Define the (other) unit: ", "Other measurement type....")
@@ -83,9 +82,8 @@ Public Class Converter
 
     Private Sub ExportRecipe_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExportRecipe.Click
         On Error GoTo append
-        Dim testPath As String
+        Dim answer As String
         Dim responses As String
-        Dim CMB = Chr(13) & Chr(10)
 
         ' Export checks Counter.full_active on its own, separately from the enabled state set at
         ' load.
@@ -124,9 +122,9 @@ Public Class Converter
             x.Close()
             'to read files
 
-            testPath = MsgBox("This conversion information was saved to : " & Pather & ". Would you like to open it now?", vbYesNo, "Export completed successfully)")
+            answer = MsgBox("This conversion information was saved to : " & Pather & ". Would you like to open it now?", vbYesNo, "Export completed successfully)")
 
-            If testPath = vbYes Then
+            If answer = vbYes Then
                 System.Diagnostics.Process.Start(Pather)
             Else
             End If
@@ -143,7 +141,7 @@ append:
             Case 76
                 Dim p_exists As Boolean = False
                 Dim r1 As Boolean = False
-                responses = MsgBox("An error # " & Err.Number & " has occurred. This is due to a folder not being created or has been moved. Please click yes to create the following neccessary folder(s):" & CMB & CMB & Pather & ". Clicking ''No'' will result in a cancellation of the export routine.", vbYesNo, "Create Missing Directory(ies)")
+                responses = MsgBox("An error # " & Err.Number & " has occurred. This is due to a folder not being created or has been moved. Please click yes to create the following neccessary folder(s):" & vbCrLf & vbCrLf & Pather & ". Clicking ''No'' will result in a cancellation of the export routine.", vbYesNo, "Create Missing Directory(ies)")
                 If responses = vbYes Then
                     p_exists = My.Computer.FileSystem.DirectoryExists(My.Application.Info.DirectoryPath & "\Recipes")
                     If p_exists = False Then

@@ -14,13 +14,12 @@ Public Class Custom_List
 
         Dim ingredient_editor As String = ""
         Dim got_ingredient As String
-        Dim line_increment_constant As String = (ControlChars.Cr & ControlChars.Lf)
         Dim selected_ingredient As Integer
 
         selected_ingredient = ItemList.SelectedIndex
         ' SelectedIndex is -1 when the double-click lands where no item is selected.
         If selected_ingredient < 0 Then Exit Sub
-        got_ingredient = MsgBox("You have selected an item entry to change. Your selected entry says:" & line_increment_constant & line_increment_constant & ItemList.Text & line_increment_constant & line_increment_constant & "Is this the item you would like to edit?", MsgBoxStyle.YesNoCancel, "Confirm ingredient entry to edit...")
+        got_ingredient = MsgBox("You have selected an item entry to change. Your selected entry says:" & vbCrLf & vbCrLf & ItemList.Text & vbCrLf & vbCrLf & "Is this the item you would like to edit?", MsgBoxStyle.YesNoCancel, "Confirm ingredient entry to edit...")
 
         If got_ingredient = MsgBoxResult.Yes Then
             ingredient_editor = InputBox("Please make your changes to the following entry and then click ''OK'' to save them.", "Edit Ingredient Entry...", ItemList.Text)
@@ -70,7 +69,6 @@ Public Class Custom_List
         Exit Sub
 
 Fncerror:  'handle any error that you can
-        Dim errorNum As Integer = Err.Number
         MsgBox("An error # " & Err.Number & " has occurred. This means " & Err.Description)
     End Sub
 

@@ -21,7 +21,7 @@ Public Class Shopping_List
 
         Dim tr_obj As System.IO.StreamReader 'Object in charge of open, reading, closing the text file that contains the recipe
         Dim Cat_Change_Count As Integer = 0 'Checks when the item belongs to a new category
-        Dim Issue_Temp As Object
+        Dim Checked_Index As Object
         Dim m As Integer = 0 'Counter for for..loop
         Dim b As Integer 'Counter for the recipe list loop and the file loop
         Dim line_count As Long = 0 'Total line count of the file (for error reporting only)
@@ -189,65 +189,65 @@ Public Class Shopping_List
         For a = 0 To Recipe_List.CheckedItems.Count - 1 'Search every checked index for what group it resides in
             ' CheckedIndices and CheckedItems list the same entries in the same order, so position
             ' a in both refers to one dish.
-            Issue_Temp = Recipe_List.CheckedIndices.Item(a)
+            Checked_Index = Recipe_List.CheckedIndices.Item(a)
 
             ' The groups are tested in this fixed order and the first match wins, so an index that
             ' falls in two ranges goes to the earlier group.
-            If Issue_Temp >= App_Range(0) And Issue_Temp <= App_Range(1) Then 'Checks if in Appetizers group
+            If Checked_Index >= App_Range(0) And Checked_Index <= App_Range(1) Then 'Checks if in Appetizers group
                 Item_List(Total_Count) = "Appetizer" 'Add it to what FILE to check
                 Dish_List(Total_Count) = Recipe_List.CheckedItems.Item(a) 'Add it to what DISH to check in the file later
                 Total_Count = Total_Count + 1
                 GoTo Next_checked_item
             End If
-            If Issue_Temp >= Dessert_Range(0) And Issue_Temp <= Dessert_Range(1) Then 'Checks if in Dessert group
+            If Checked_Index >= Dessert_Range(0) And Checked_Index <= Dessert_Range(1) Then 'Checks if in Dessert group
                 Item_List(Total_Count) = "Dessert"
                 Dish_List(Total_Count) = Recipe_List.CheckedItems.Item(a) 'Add it to what DISH to check in the file later
                 Total_Count = Total_Count + 1
                 GoTo Next_checked_item
             End If
-            If Issue_Temp >= Drink_Range(0) And Issue_Temp <= Drink_Range(1) Then 'Checks if in Drinks group
+            If Checked_Index >= Drink_Range(0) And Checked_Index <= Drink_Range(1) Then 'Checks if in Drinks group
                 Item_List(Total_Count) = "Drink"
                 Dish_List(Total_Count) = Recipe_List.CheckedItems.Item(a) 'Add it to what DISH to check in the file later
                 Total_Count = Total_Count + 1
                 GoTo Next_checked_item
             End If
-            If Issue_Temp >= Entree_Range(0) And Issue_Temp <= Entree_Range(1) Then 'Checks if in Entrees group
+            If Checked_Index >= Entree_Range(0) And Checked_Index <= Entree_Range(1) Then 'Checks if in Entrees group
                 Item_List(Total_Count) = "Entree"
                 Dish_List(Total_Count) = Recipe_List.CheckedItems.Item(a) 'Add it to what DISH to check in the file later
                 Total_Count = Total_Count + 1
                 GoTo Next_checked_item
             End If
-            If Issue_Temp >= Break_Range(0) And Issue_Temp <= Break_Range(1) Then 'Checks if in Breakfast group
+            If Checked_Index >= Break_Range(0) And Checked_Index <= Break_Range(1) Then 'Checks if in Breakfast group
                 Item_List(Total_Count) = "Breakfast"
                 Dish_List(Total_Count) = Recipe_List.CheckedItems.Item(a) 'Add it to what DISH to check in the file later
                 Total_Count = Total_Count + 1
                 GoTo Next_checked_item
             End If
-            If Issue_Temp >= Sand_Range(0) And Issue_Temp <= Sand_Range(1) Then 'Checks if in Sandwich group
+            If Checked_Index >= Sand_Range(0) And Checked_Index <= Sand_Range(1) Then 'Checks if in Sandwich group
                 Item_List(Total_Count) = "Sandwich"
                 Dish_List(Total_Count) = Recipe_List.CheckedItems.Item(a) 'Add it to what DISH to check in the file later
                 Total_Count = Total_Count + 1
                 GoTo Next_checked_item
             End If
-            If Issue_Temp >= Sauce_Range(0) And Issue_Temp <= Sauce_Range(1) Then 'Checks if in Sauce group
+            If Checked_Index >= Sauce_Range(0) And Checked_Index <= Sauce_Range(1) Then 'Checks if in Sauce group
                 Item_List(Total_Count) = "Sauce"
                 Dish_List(Total_Count) = Recipe_List.CheckedItems.Item(a) 'Add it to what DISH to check in the file later
                 Total_Count = Total_Count + 1
                 GoTo Next_checked_item
             End If
-            If Issue_Temp >= Side_Range(0) And Issue_Temp <= Side_Range(1) Then 'Checks if in Side group
+            If Checked_Index >= Side_Range(0) And Checked_Index <= Side_Range(1) Then 'Checks if in Side group
                 Item_List(Total_Count) = "Side"
                 Dish_List(Total_Count) = Recipe_List.CheckedItems.Item(a) 'Add it to what DISH to check in the file later
                 Total_Count = Total_Count + 1
                 GoTo Next_checked_item
             End If
-            If Issue_Temp >= Other_Range(0) And Issue_Temp <= Other_Range(1) Then 'Checks if in Other group
+            If Checked_Index >= Other_Range(0) And Checked_Index <= Other_Range(1) Then 'Checks if in Other group
                 Item_List(Total_Count) = "Other"
                 Dish_List(Total_Count) = Recipe_List.CheckedItems.Item(a) 'Add it to what DISH to check in the file later
                 Total_Count = Total_Count + 1
                 GoTo Next_checked_item
             End If
-            If Issue_Temp >= Crock_Range(0) And Issue_Temp <= Crock_Range(1) Then 'Checks if in Crock pots group
+            If Checked_Index >= Crock_Range(0) And Checked_Index <= Crock_Range(1) Then 'Checks if in Crock pots group
                 Item_List(Total_Count) = "Crock Pot"
                 Dish_List(Total_Count) = Recipe_List.CheckedItems.Item(a) 'Add it to what DISH to check in the file later
                 Total_Count = Total_Count + 1
@@ -265,7 +265,7 @@ Next_checked_item:
             Dim Recipes_file As String = My.Application.Info.DirectoryPath & "\Recipes\" & Item_List(b) & ".txt" 'The category file that holds the recipe
             tr_obj = New System.IO.StreamReader(Recipes_file)
             ReadLine_Bool = False
-            Dim All_DishNames(0 To 1000) As Object
+            Dim Recipe_Lines(0 To 1000) As Object
             Dim m2 As Integer = 0
 
             Do 'Read the files on the scanned list in the next 2 lines
@@ -276,15 +276,15 @@ Next_checked_item:
                 Recipe_Name = Microsoft.VisualBasic.Right(Nxt_cut, Nxt_cut.Length - 8) 'Strips out the recipes number and tab
                 If Recipe_Name = Dish_List(b) Then 'Does the recipe that was read in, match one of the checked dishes
                     ' A recipe block runs up to and including the first line that starts with
-                    ' "This recipe". All_DishNames holds 1001 lines, 0 to 1000.
+                    ' "This recipe". Recipe_Lines holds 1001 lines, 0 to 1000.
                     Do
                         line_count = line_count + 1 'Keep track of what line it's on in case an error occurs
-                        All_DishNames(m2) = tr_obj.ReadLine
+                        Recipe_Lines(m2) = tr_obj.ReadLine
                         m2 = m2 + 1
-                    Loop Until Microsoft.VisualBasic.Left(All_DishNames(m2 - 1), 11) = "This recipe"
+                    Loop Until Microsoft.VisualBasic.Left(Recipe_Lines(m2 - 1), 11) = "This recipe"
                     All_Lines = Recipe_Name & vbCrLf
                     For p = 0 To m2 'Add the buffer and non-changing data into the lists
-                        All_Lines = All_Lines & "Array Index : " & p & " = " & All_DishNames(p) & vbCrLf
+                        All_Lines = All_Lines & "Array Index : " & p & " = " & Recipe_Lines(p) & vbCrLf
                     Next
                     ReadLine_Bool = True
 
@@ -300,8 +300,8 @@ Next_checked_item:
             ' The markers must match exactly, trailing spaces included: two after "INGREDIENTS :"
             ' and one after "DIRECTIONS :". Lines before index 9 are never searched.
             For c2 = 9 To m2
-                If All_DishNames(c2) = "INGREDIENTS :  " Then Ing_Index = c2
-                If All_DishNames(c2) = "DIRECTIONS : " Then Dir_Line = c2 - 1
+                If Recipe_Lines(c2) = "INGREDIENTS :  " Then Ing_Index = c2
+                If Recipe_Lines(c2) = "DIRECTIONS : " Then Dir_Line = c2 - 1
             Next
             Ingred_String = ""
             Ingred_list.Items.Add("Ingredient List for : " & Recipe_Name)
@@ -309,7 +309,7 @@ Next_checked_item:
             ' DIRECTIONS. When a marker is not found, Ing_Index and Dir_Line keep the 0 they are
             ' reset to for each dish.
             For c2 = Ing_Index + 1 To Dir_Line
-                Ingred_list.Items.Add(All_DishNames(c2))
+                Ingred_list.Items.Add(Recipe_Lines(c2))
             Next
             ReadLine_Bool = False
             ' line_count only counts lines within the file being read, so the error message
@@ -356,7 +356,6 @@ DS_error:
         Dim tr_obj As System.IO.StreamWriter = New System.IO.StreamWriter(My.Application.Info.DirectoryPath & "\Recipes\Exports\Shopping List.txt")
         Dim Question As String
         Dim a As Integer
-        Dim first_chr As String = Chr(13) + Chr(10) 'Used to create the newline
 
         For a = 0 To Ingred_list.Items.Count - 1
             tr_obj.WriteLine(Ingred_list.Items.Item(a))
@@ -366,14 +365,13 @@ DS_error:
         tr_obj.Flush()
         tr_obj.Close()
 
-        Question = MsgBox("File exported to:" & first_chr & first_chr & My.Application.Info.DirectoryPath & "\Recipes\Exports\Shopping List.txt. Would you like to open the file now?", MsgBoxStyle.YesNo, "Export Complete... Open?")
+        Question = MsgBox("File exported to:" & vbCrLf & vbCrLf & My.Application.Info.DirectoryPath & "\Recipes\Exports\Shopping List.txt. Would you like to open the file now?", MsgBoxStyle.YesNo, "Export Complete... Open?")
         'creates the shopping list file from the recapes that were scanned at the Scan button
         If Question = vbYes Then Process.Start(My.Application.Info.DirectoryPath & "\Recipes\Exports\Shopping List.txt")
 
         Exit Sub
 
 export_list_error:
-        Dim errNum As Integer : errNum = Err.Number
         MsgBox("An error # " & Err.Number & " has occurred. This means " & Err.Description)
     End Sub
 
