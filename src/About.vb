@@ -12,10 +12,7 @@ Public Class About
         ' the form loads again.
         COMP.Text = "Registered To : " & Counter.reg_comp.Text
 
-        ' A multiline TextBox breaks lines only on CR+LF, which Constants.vbNewLine supplies. This
-        ' local name shadows the built-in vbNewLine within this method.
-        Dim vbnewline As String
-        vbnewline = Constants.vbNewLine
+        ' A multiline TextBox breaks lines only on CR+LF, which vbNewLine supplies.
         NOTES.Text = "REVISION NFO: " & vbnewline & "------------------------------" & vbnewline & "VER: 2.2.1.X = VERY ROUGH LAYOUT VERSION" & vbnewline & "VER: 2.3.0.0 = CLOSER COLORS BETTER, FRIENDLIER, CLEANER" & vbnewline & "VER 2.3.2 = CLOSING IN ON FINISHED COMMERCIAL PRODUCT. MORE CONVERSION ARE DONE AND ADDED ACTIVATION FOR LICENSES IS UNDER WAY. THIS VERSION ALSO HAS A COMPLAINT MAKER" & vbnewline & "VER. 2.3.4.0 : ALMOST ALL NECCESSARY CONVERSIONS COMPLETED. ACTIVATION KIT IN PLACE. FULL RECIPE CONVERSION STILL NEEDED. SECOND ACTIVATION ROUTINE STILL NEEDED."
 
         ' Entries are appended oldest first, each starting on a new line. The doubled apostrophes

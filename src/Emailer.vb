@@ -144,8 +144,6 @@ Public Class Emailer
         Exit Sub
 
 Err_Control:
-        Dim err_value As Integer
-        err_value = Err.Number
         MsgBox("An error # " & Err.Number & " has occurred. This means " & Err.Description)
 
 

@@ -441,11 +441,11 @@ Public Class Mixer
     ''' </summary>
     Private Sub Figure_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Figure.Click
         If Calc_Units.Text <> "nothing" And RequiredServs.Text <> "" And Val(servings.Text) <> 0 Then
-            Dim ok As Object
-            ok = Val(RequiredServs.Text) / Val(servings.Text)
+            Dim ratio As Object
+            ratio = Val(RequiredServs.Text) / Val(servings.Text)
             ' The result is in the ending measure chosen in measure2, because Calc_Units already
             ' holds the converted amount.
-            Req_amnt.Text = Val(Calc_Units.Text) * ok
+            Req_amnt.Text = Val(Calc_Units.Text) * ratio
         End If
     End Sub
 
@@ -504,11 +504,11 @@ Public Class Mixer
         Dim ANSWER As Object
 
 label1:
-        ' MsgBox returns 6 (Yes) while the user wants to add more. Each extra note is appended on
+        ' MsgBox returns Yes while the user wants to add more. Each extra note is appended on
         ' a new line, and the loop ends only on No.
         ANSWER = MsgBox("Anything else you'd like to say?", MsgBoxStyle.YesNo)
 
-        If ANSWER = 6 Then
+        If ANSWER = vbYes Then
             ADDITIONAL = ADDITIONAL & BR & InputBox("Additional suggestion: ", " More suggestions....")
             GoTo label1
         Else
@@ -564,8 +564,6 @@ label1:
         MsgBox("You have submitted your suggestion. Thank you." & BR & BR & "You should receive a response within 48 hours, as we have to weigh all suggestions, and what not...", MsgBoxStyle.Information, "Chef's Dream Suggestion Emailed")
         Exit Sub
 oops:
-        Dim WHATERROR As Integer = Err.Number
-
         ' Err.Number and Err.Description come from whichever statement failed, not only from the
         ' mail send.
         MsgBox("An error occurred while making your suggestion. The error code is : " & Err.Number & "; This means : " & Err.Description & ". Check your internet connection and try again.", MsgBoxStyle.Information, "Error Occurred")
