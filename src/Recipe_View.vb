@@ -1519,7 +1519,6 @@ local_err:
             goal = goal + 1
             dist = dist + 1
         Loop While temp(dist - 1) <> "--------------------------------------------"
-        dsm(2) = dist
         c_tr = "Ingredients and Directions Filled,figuring array spots, ..."
 
         ' x is the number of ingredient lines. For example, a separator at temp(15) stores
